@@ -1,0 +1,322 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmImportEnsen
+    Inherits Gslsn08.Win.Forms.Form_Cust
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnImport = New System.Windows.Forms.Button
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ckbAllSelect = New System.Windows.Forms.CheckBox
+        Me.tsmSelectedUnCheck = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmSelectedCheck = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.tsmLineView = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmEdit = New System.Windows.Forms.ToolStripMenuItem
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.dgvEnsenLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
+        Me.LineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.clmBikou = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.bsEnsenSekouMasterImport = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsDataMainte = New Menu.dsDataMainte
+        Me.bsEnsenSekouTettou = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsEnsenSekouMaster = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsEnsenSekouJyuudan = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsEnsenSekouTettouImport = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsEnsenSekouJyuudanImport = New System.Windows.Forms.BindingSource(Me.components)
+        Me.taEnsenSekouMaster = New Menu.dsDataMainteTableAdapters.EnsenSekouMasterTableAdapter
+        Me.taEnsenSekou = New Menu.dsDataMainteTableAdapters.EnsenSekouTableAdapter
+        Dim Label1 As System.Windows.Forms.Label = New System.Windows.Forms.Label
+        Me.ContextMenuStrip1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.dgvEnsenLine, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsEnsenSekouMasterImport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsDataMainte, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsEnsenSekouTettou, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsEnsenSekouMaster, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsEnsenSekouJyuudan, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsEnsenSekouTettouImport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsEnsenSekouJyuudanImport, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Label1.AutoSize = True
+        Label1.Location = New System.Drawing.Point(16, 27)
+        Label1.Name = "Label1"
+        Label1.Size = New System.Drawing.Size(509, 24)
+        Label1.TabIndex = 1
+        Label1.Text = "線路名を右クリックまたは、ダブルクリックで線路情報を確認できます。また、右クリックで" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "任意の線路名に変更したうえで" & _
+            "、インポートする事が可能です。"
+        '
+        'btnClose
+        '
+        Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnClose.Location = New System.Drawing.Point(464, 335)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(91, 23)
+        Me.btnClose.TabIndex = 1
+        Me.btnClose.Text = "閉じる"
+        Me.btnClose.UseVisualStyleBackColor = True
+        '
+        'btnImport
+        '
+        Me.btnImport.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnImport.Location = New System.Drawing.Point(368, 335)
+        Me.btnImport.Name = "btnImport"
+        Me.btnImport.Size = New System.Drawing.Size(91, 23)
+        Me.btnImport.TabIndex = 0
+        Me.btnImport.Text = "インポート"
+        Me.btnImport.UseVisualStyleBackColor = True
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(162, 6)
+        '
+        'ckbAllSelect
+        '
+        Me.ckbAllSelect.AutoSize = True
+        Me.ckbAllSelect.Location = New System.Drawing.Point(84, 71)
+        Me.ckbAllSelect.Name = "ckbAllSelect"
+        Me.ckbAllSelect.Size = New System.Drawing.Size(15, 14)
+        Me.ckbAllSelect.TabIndex = 2
+        Me.ckbAllSelect.UseVisualStyleBackColor = True
+        '
+        'tsmSelectedUnCheck
+        '
+        Me.tsmSelectedUnCheck.Name = "tsmSelectedUnCheck"
+        Me.tsmSelectedUnCheck.Size = New System.Drawing.Size(165, 22)
+        Me.tsmSelectedUnCheck.Text = "選択項目のチェックを外す"
+        '
+        'tsmSelectedCheck
+        '
+        Me.tsmSelectedCheck.Name = "tsmSelectedCheck"
+        Me.tsmSelectedCheck.Size = New System.Drawing.Size(165, 22)
+        Me.tsmSelectedCheck.Text = "選択項目にチェック"
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSelectedCheck, Me.tsmSelectedUnCheck, Me.ToolStripSeparator1, Me.tsmLineView, Me.tsmEdit})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.ShowImageMargin = False
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(166, 98)
+        '
+        'tsmLineView
+        '
+        Me.tsmLineView.Name = "tsmLineView"
+        Me.tsmLineView.Size = New System.Drawing.Size(165, 22)
+        Me.tsmLineView.Text = "線路情報を表示"
+        '
+        'tsmEdit
+        '
+        Me.tsmEdit.Name = "tsmEdit"
+        Me.tsmEdit.Size = New System.Drawing.Size(165, 22)
+        Me.tsmEdit.Text = "線路名の編集"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.ckbAllSelect)
+        Me.GroupBox1.Controls.Add(Label1)
+        Me.GroupBox1.Controls.Add(Me.dgvEnsenLine)
+        Me.GroupBox1.Location = New System.Drawing.Point(16, 16)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(544, 310)
+        Me.GroupBox1.TabIndex = 5
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "線路選択"
+        '
+        'dgvEnsenLine
+        '
+        Me.dgvEnsenLine.AllowUserToAddRows = False
+        Me.dgvEnsenLine.AllowUserToDeleteRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.Silver
+        Me.dgvEnsenLine.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgvEnsenLine.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.dgvEnsenLine.AutoGenerateColumns = False
+        Me.dgvEnsenLine.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgvEnsenLine.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgvEnsenLine.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.dgvEnsenLine.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgvEnsenLine.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.clmCheck, Me.LineNameDataGridViewTextBoxColumn, Me.clmBikou})
+        Me.dgvEnsenLine.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.dgvEnsenLine.DataSource = Me.bsEnsenSekouMasterImport
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(187, Byte), Integer))
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgvEnsenLine.DefaultCellStyle = DataGridViewCellStyle3
+        Me.dgvEnsenLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.CellSelect
+        Me.dgvEnsenLine.Location = New System.Drawing.Point(8, 67)
+        Me.dgvEnsenLine.Name = "dgvEnsenLine"
+        Me.dgvEnsenLine.ReadOnly = True
+        Me.dgvEnsenLine.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        DataGridViewCellStyle4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.Color.Black
+        Me.dgvEnsenLine.RowsDefaultCellStyle = DataGridViewCellStyle4
+        Me.dgvEnsenLine.RowTemplate.Height = 21
+        Me.dgvEnsenLine.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvEnsenLine.ShowRowNumber = True
+        Me.dgvEnsenLine.Size = New System.Drawing.Size(528, 232)
+        Me.dgvEnsenLine.TabIndex = 0
+        '
+        'clmCheck
+        '
+        Me.clmCheck.DataPropertyName = "CheckImport"
+        Me.clmCheck.HeaderText = "選択   "
+        Me.clmCheck.Name = "clmCheck"
+        Me.clmCheck.ReadOnly = True
+        Me.clmCheck.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.clmCheck.Width = 55
+        '
+        'LineNameDataGridViewTextBoxColumn
+        '
+        Me.LineNameDataGridViewTextBoxColumn.DataPropertyName = "LineName"
+        Me.LineNameDataGridViewTextBoxColumn.HeaderText = "線　　路　　名"
+        Me.LineNameDataGridViewTextBoxColumn.Name = "LineNameDataGridViewTextBoxColumn"
+        Me.LineNameDataGridViewTextBoxColumn.ReadOnly = True
+        Me.LineNameDataGridViewTextBoxColumn.Width = 250
+        '
+        'clmBikou
+        '
+        Me.clmBikou.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.clmBikou.DataPropertyName = "Bikou"
+        Me.clmBikou.HeaderText = "備　　考"
+        Me.clmBikou.Name = "clmBikou"
+        Me.clmBikou.ReadOnly = True
+        '
+        'bsEnsenSekouMasterImport
+        '
+        Me.bsEnsenSekouMasterImport.DataMember = "EnsenSekouMasterImport"
+        Me.bsEnsenSekouMasterImport.DataSource = Me.dsDataMainte
+        '
+        'dsDataMainte
+        '
+        Me.dsDataMainte.DataSetName = "dsDataMainte"
+        Me.dsDataMainte.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'bsEnsenSekouTettou
+        '
+        Me.bsEnsenSekouTettou.DataMember = "EnsenSekouMaster_EnsenSekou"
+        Me.bsEnsenSekouTettou.DataSource = Me.bsEnsenSekouMaster
+        '
+        'bsEnsenSekouMaster
+        '
+        Me.bsEnsenSekouMaster.DataMember = "EnsenSekouMaster"
+        Me.bsEnsenSekouMaster.DataSource = Me.dsDataMainte
+        '
+        'bsEnsenSekouJyuudan
+        '
+        Me.bsEnsenSekouJyuudan.DataMember = "EnsenSekouMaster_EnsenSekou"
+        Me.bsEnsenSekouJyuudan.DataSource = Me.bsEnsenSekouMaster
+        '
+        'bsEnsenSekouTettouImport
+        '
+        Me.bsEnsenSekouTettouImport.DataMember = "EnsenSekouMasterImport_EnsenSekouImport"
+        Me.bsEnsenSekouTettouImport.DataSource = Me.bsEnsenSekouMasterImport
+        '
+        'bsEnsenSekouJyuudanImport
+        '
+        Me.bsEnsenSekouJyuudanImport.DataMember = "EnsenSekouMasterImport_EnsenSekouImport"
+        Me.bsEnsenSekouJyuudanImport.DataSource = Me.bsEnsenSekouMasterImport
+        '
+        'taEnsenSekouMaster
+        '
+        Me.taEnsenSekouMaster.ClearBeforeFill = True
+        '
+        'taEnsenSekou
+        '
+        Me.taEnsenSekou.ClearBeforeFill = True
+        '
+        'FrmImportEnsen
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(577, 368)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnImport)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.FormMaximumSize = New System.Drawing.Size(-1, 1200)
+        Me.FormMaxWidth = True
+        Me.FormMinHeight = True
+        Me.FormMinimumSize = New System.Drawing.Size(-1, -1)
+        Me.FormMinWidth = True
+        Me.Name = "FrmImportEnsen"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "延線施工のインポート"
+        Me.ContextMenuStrip1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.dgvEnsenLine, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsEnsenSekouMasterImport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsDataMainte, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsEnsenSekouTettou, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsEnsenSekouMaster, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsEnsenSekouJyuudan, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsEnsenSekouTettouImport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsEnsenSekouJyuudanImport, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnImport As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ckbAllSelect As System.Windows.Forms.CheckBox
+    Friend WithEvents tsmSelectedUnCheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSelectedCheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmLineView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bsEnsenSekouMaster As System.Windows.Forms.BindingSource
+    Friend WithEvents dsDataMainte As Menu.dsDataMainte
+    Friend WithEvents taEnsenSekouMaster As Menu.dsDataMainteTableAdapters.EnsenSekouMasterTableAdapter
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvEnsenLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents bsEnsenSekouTettou As System.Windows.Forms.BindingSource
+    Friend WithEvents bsEnsenSekouJyuudan As System.Windows.Forms.BindingSource
+    Friend WithEvents taEnsenSekou As Menu.dsDataMainteTableAdapters.EnsenSekouTableAdapter
+    Friend WithEvents bsEnsenSekouMasterImport As System.Windows.Forms.BindingSource
+    Friend WithEvents bsEnsenSekouTettouImport As System.Windows.Forms.BindingSource
+    Friend WithEvents bsEnsenSekouJyuudanImport As System.Windows.Forms.BindingSource
+    Friend WithEvents tsmEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents clmCheck As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents LineNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clmBikou As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
