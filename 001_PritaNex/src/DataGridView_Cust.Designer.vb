@@ -25,6 +25,6 @@ Partial Class DataGridView_Cust
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        components = New ComponentModel.Container()
+        components = New System.ComponentModel.Container()
     End Sub
 End Class

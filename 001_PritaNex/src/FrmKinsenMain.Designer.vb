@@ -64,9 +64,9 @@ Partial Class FrmKinsenMain
         Me.btnTest = New System.Windows.Forms.Button
         Me.gpbLineName = New System.Windows.Forms.GroupBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.txtLineName = New Gslsn08.Win.Forms.TextBox_Cust
-        Me.dgvTettou = New Gslsn08.Win.Forms.DataGridView_Cust
-        Me.dgvJyuudan = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.txtLineName = New PritaNex.TextBox_Cust
+        Me.dgvTettou = New PritaNex.DataGridView_Cust
+        Me.dgvJyuudan = New PritaNex.DataGridView_Cust
         lblTettouNoCN = New System.Windows.Forms.Label
         lblL1CN = New System.Windows.Forms.Label
         lblL2CN = New System.Windows.Forms.Label
@@ -697,10 +697,10 @@ Partial Class FrmKinsenMain
         Me.dgvTettou.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.dgvTettou.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTettou.ColumnHeadersVisible = False
-        Me.dgvTettou.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.LeftRight
+        Me.dgvTettou.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvTettou.Location = New System.Drawing.Point(8, 40)
         Me.dgvTettou.Name = "dgvTettou"
-        Me.dgvTettou.RightLeftFocus = Gslsn08.Win.Forms.DataGridView_Cust.RightLeftMode_Type.LeftRight
+        Me.dgvTettou.RightLeftFocus = PritaNex.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvTettou.RowHeadersWidth = 24
         Me.dgvTettou.RowTemplate.Height = 21
         Me.dgvTettou.Size = New System.Drawing.Size(704, 297)
@@ -712,10 +712,10 @@ Partial Class FrmKinsenMain
         Me.dgvJyuudan.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.dgvJyuudan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJyuudan.ColumnHeadersVisible = False
-        Me.dgvJyuudan.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.LeftRight
+        Me.dgvJyuudan.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvJyuudan.Location = New System.Drawing.Point(8, 48)
         Me.dgvJyuudan.Name = "dgvJyuudan"
-        Me.dgvJyuudan.RightLeftFocus = Gslsn08.Win.Forms.DataGridView_Cust.RightLeftMode_Type.LeftRight
+        Me.dgvJyuudan.RightLeftFocus = PritaNex.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvJyuudan.RowHeadersWidth = 24
         Me.dgvJyuudan.RowTemplate.Height = 21
         Me.dgvJyuudan.Size = New System.Drawing.Size(216, 276)
@@ -772,9 +772,9 @@ Partial Class FrmKinsenMain
     Friend WithEvents lblLineName As System.Windows.Forms.Label
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Friend WithEvents btnClose As System.Windows.Forms.Button
-    Friend WithEvents txtLineName As Gslsn08.Win.Forms.TextBox_Cust
-    Friend WithEvents dgvTettou As Gslsn08.Win.Forms.DataGridView_Cust
-    Friend WithEvents dgvJyuudan As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents txtLineName As PritaNex.TextBox_Cust
+    Friend WithEvents dgvTettou As PritaNex.DataGridView_Cust
+    Friend WithEvents dgvJyuudan As PritaNex.DataGridView_Cust
     Friend WithEvents btnKinsenView As System.Windows.Forms.Button
     Friend WithEvents btnTest As System.Windows.Forms.Button
     Friend WithEvents gpbRowEdit As System.Windows.Forms.GroupBox

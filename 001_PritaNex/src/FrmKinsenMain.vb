@@ -311,7 +311,7 @@ Public Class FrmKinsenMain
     'Deleteキーを押した時の処理
     Private Sub dgv_KeyDown(ByVal sender As Object, _
                             ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvTettou.KeyDown, dgvJyuudan.KeyDown
-        Dim dgv As Gslsn08.Win.Forms.DataGridView_Cust = CType(sender, Gslsn08.Win.Forms.DataGridView_Cust)
+        Dim dgv As PritaNex.DataGridView_Cust = CType(sender, PritaNex.DataGridView_Cust)
 
         If e.KeyData = Keys.Delete Then
             If dgv Is Me.dgvTettou Then
@@ -358,7 +358,7 @@ Public Class FrmKinsenMain
     Private Sub dgvTettou_CellEnter(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
                                     Handles dgvTettou.CellEnter
-        Dim dgv As Gslsn08.Win.Forms.DataGridView_Cust = CType(sender, Gslsn08.Win.Forms.DataGridView_Cust)
+        Dim dgv As PritaNex.DataGridView_Cust = CType(sender, PritaNex.DataGridView_Cust)
 
         If dgv Is Me.dgvTettou Then
             If dgv.Columns(e.ColumnIndex).Name = dgv.Columns("＊").Name Then
@@ -377,7 +377,7 @@ Public Class FrmKinsenMain
         ' moment would address indexes that no longer line up.
         If Me.IsDeleting = True OrElse Me.IsResetting = True Then Exit Sub
 
-        Dim dgv As Gslsn08.Win.Forms.DataGridView_Cust = CType(sender, Gslsn08.Win.Forms.DataGridView_Cust)
+        Dim dgv As PritaNex.DataGridView_Cust = CType(sender, PritaNex.DataGridView_Cust)
 
 
         If dgv.CurrentCell Is Nothing Then Exit Sub
@@ -404,7 +404,7 @@ Public Class FrmKinsenMain
     Private Sub dgvMain_Scroll(ByVal sender As Object, _
                                ByVal e As System.Windows.Forms.ScrollEventArgs) _
                                Handles dgvTettou.Scroll, dgvJyuudan.Scroll
-        Dim dgv As Gslsn08.Win.Forms.DataGridView_Cust = CType(sender, Gslsn08.Win.Forms.DataGridView_Cust)
+        Dim dgv As PritaNex.DataGridView_Cust = CType(sender, PritaNex.DataGridView_Cust)
         Dim iFirstRow As Integer
         If dgv Is Me.dgvTettou AndAlso dgv.Enabled = True Then
             iFirstRow = dgvTettou.FirstDisplayedScrollingRowIndex
@@ -427,7 +427,7 @@ Public Class FrmKinsenMain
 
     '背景色を変更する(Silver or White)
     'enbl:True--White、False--Silver
-    Private Sub DgvBackGraundColor(ByRef dgv As Gslsn08.Win.Forms.DataGridView_Cust, _
+    Private Sub DgvBackGraundColor(ByRef dgv As PritaNex.DataGridView_Cust, _
                                    ByVal enbl As Boolean)
         If dgv Is Me.dgvTettou Then
             If enbl = True Then
@@ -500,7 +500,7 @@ Public Class FrmKinsenMain
 
 
     'DataGridViewの行拡大や列幅変更を禁止する
-    Private Sub DgvSetting(ByRef dgv As Gslsn08.Win.Forms.DataGridView_Cust)
+    Private Sub DgvSetting(ByRef dgv As PritaNex.DataGridView_Cust)
         With dgv
             '行の拡大、列幅の変更を禁止
             .AllowUserToResizeRows = False
@@ -741,7 +741,7 @@ Public Class FrmKinsenMain
         dgv.CurrentCell.Style.SelectionBackColor = Nothing
     End Sub
 
-    Private Sub DgvLastRowVisibleChang(ByRef dgv As Gslsn08.Win.Forms.DataGridView_Cust)
+    Private Sub DgvLastRowVisibleChang(ByRef dgv As PritaNex.DataGridView_Cust)
         For i As Integer = 0 To dgv.RowCount - 1
             If i = dgv.RowCount - 1 Then
                 dgv.Rows(i).Visible = False
@@ -756,7 +756,7 @@ Public Class FrmKinsenMain
     ''' and the first tower has none. A DataGridView cannot hide the row holding the current cell,
     ''' so the current cell is moved to row 1 first. At least two rows are required.
     ''' </summary>
-    Private Sub DgvFirstRowVisibleChange(ByRef dgv As Gslsn08.Win.Forms.DataGridView_Cust)
+    Private Sub DgvFirstRowVisibleChange(ByRef dgv As PritaNex.DataGridView_Cust)
         For i As Integer = 0 To dgv.RowCount - 1
             If i = 0 Then
                 If dgv.CurrentRow Is dgv.Rows(i) Then

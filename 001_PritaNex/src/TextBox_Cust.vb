@@ -30,6 +30,16 @@ Public Class TextBox_Cust
         End Set
     End Property
 
+    'デザイナで設定するメモ、別名、文字列リスト
+    <System.ComponentModel.Category("動作2")> _
+    Public Property Memo As String
+
+    <System.ComponentModel.Category("動作2")> _
+    Public Property Name2 As String
+
+    <System.ComponentModel.Category("動作2")> _
+    Public Property StringList As System.Collections.Specialized.StringCollection
+
     ''' <summary>
     ''' Designer naming rule: the property is written to designer code only when it is not None, and
     ''' Reset in the property grid restores None.

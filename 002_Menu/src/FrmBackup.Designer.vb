@@ -33,7 +33,7 @@ Partial Class FrmBackup
         Me.Label2 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.btnSaveDirectryReference = New System.Windows.Forms.Button
-        Me.txtSaveDirectry = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtSaveDirectry = New PritaNex.TextBox_Cust
         Label1 = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -198,6 +198,6 @@ Partial Class FrmBackup
     Friend WithEvents btnStart As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents txtSaveDirectry As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtSaveDirectry As PritaNex.TextBox_Cust
     Friend WithEvents btnSaveDirectryReference As System.Windows.Forms.Button
 End Class

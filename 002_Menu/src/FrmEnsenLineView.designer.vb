@@ -79,7 +79,7 @@ Partial Class FrmEnsenLineView
         Me.btnClose = New System.Windows.Forms.Button
         Me.gpbLineNameEdit = New System.Windows.Forms.GroupBox
         Me.btnLineNameEdit = New System.Windows.Forms.Button
-        Me.dgvTettou = New DMEnsenSekou.DataGridView_Cust
+        Me.dgvTettou = New PritaNex.DataGridView_Cust
         Me.clmTettouNo = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TettouNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.L1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -87,7 +87,7 @@ Partial Class FrmEnsenLineView
         Me.L3DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Shita1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Shita2DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.dgvJyuudan = New DMEnsenSekou.DataGridView_Cust
+        Me.dgvJyuudan = New PritaNex.DataGridView_Cust
         Me.NoToNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.HDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.SDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -650,7 +650,7 @@ Partial Class FrmEnsenLineView
         DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvTettou.DefaultCellStyle = DataGridViewCellStyle4
-        Me.dgvTettou.EnterFocus = DMEnsenSekou.DataGridView_Cust.EnterMode_Type.EnterFocus
+        Me.dgvTettou.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvTettou.Location = New System.Drawing.Point(8, 54)
         Me.dgvTettou.MultiSelect = False
         Me.dgvTettou.Name = "dgvTettou"
@@ -772,7 +772,7 @@ Partial Class FrmEnsenLineView
         DataGridViewCellStyle9.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle9.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvJyuudan.DefaultCellStyle = DataGridViewCellStyle9
-        Me.dgvJyuudan.EnterFocus = DMEnsenSekou.DataGridView_Cust.EnterMode_Type.EnterFocus
+        Me.dgvJyuudan.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvJyuudan.Location = New System.Drawing.Point(8, 46)
         Me.dgvJyuudan.MultiSelect = False
         Me.dgvJyuudan.Name = "dgvJyuudan"
@@ -898,9 +898,9 @@ Partial Class FrmEnsenLineView
     Friend WithEvents tlpClmName As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents dgvTettou As DMEnsenSekou.DataGridView_Cust
+    Friend WithEvents dgvTettou As PritaNex.DataGridView_Cust
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents dgvJyuudan As DMEnsenSekou.DataGridView_Cust
+    Friend WithEvents dgvJyuudan As PritaNex.DataGridView_Cust
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents clmTettouNo As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -36,7 +36,7 @@ Partial Class FrmExportEnsen
         Me.bsEnsenSekouJyuudan = New System.Windows.Forms.BindingSource(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.ckbAllSelect = New System.Windows.Forms.CheckBox
-        Me.dgvEnsenLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvEnsenLine = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.LineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
@@ -147,7 +147,7 @@ Partial Class FrmExportEnsen
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvEnsenLine.DefaultCellStyle = DataGridViewCellStyle3
-        Me.dgvEnsenLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.TabAndEnter
+        Me.dgvEnsenLine.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvEnsenLine.Location = New System.Drawing.Point(8, 67)
         Me.dgvEnsenLine.Name = "dgvEnsenLine"
         Me.dgvEnsenLine.ReadOnly = True
@@ -263,7 +263,7 @@ Partial Class FrmExportEnsen
     Friend WithEvents taEnsenSekou As Menu.dsDataMainteTableAdapters.EnsenSekouTableAdapter
     Friend WithEvents bsEnsenSekouJyuudan As System.Windows.Forms.BindingSource
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents dgvEnsenLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvEnsenLine As PritaNex.DataGridView_Cust
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnExport As System.Windows.Forms.Button
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip

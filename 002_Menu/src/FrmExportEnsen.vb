@@ -422,7 +422,7 @@ Public Class FrmExportEnsen
     ''' 全選択、全解除のチェックが押されたときにすべて選択、解除する
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub CheckChange()
+    Public Sub CheckChange() Implements ISelectItem.CheckChange
 
         ' An empty grid leaves the header box as it is.
         If Me.dgvEnsenLine.RowCount = 0 Then
@@ -469,7 +469,7 @@ Public Class FrmExportEnsen
     ''' 個々の項目が操作された時に呼ばれる
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub AllCheckChange()
+    Public Sub AllCheckChange() Implements ISelectItem.AllCheckChange
 
         'DGVに行がなければ、抜ける
         If Me.dgvEnsenLine.RowCount = 0 Then

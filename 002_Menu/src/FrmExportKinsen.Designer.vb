@@ -41,7 +41,7 @@ Partial Class FrmExportKinsen
         Me.bsKinsenSekouJyuudan = New System.Windows.Forms.BindingSource(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.ckbAllSelect = New System.Windows.Forms.CheckBox
-        Me.dgvKinsenLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvKinsenLine = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.LineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnClose = New System.Windows.Forms.Button
@@ -177,7 +177,7 @@ Partial Class FrmExportKinsen
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvKinsenLine.DefaultCellStyle = DataGridViewCellStyle3
-        Me.dgvKinsenLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.Enter
+        Me.dgvKinsenLine.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvKinsenLine.Location = New System.Drawing.Point(8, 67)
         Me.dgvKinsenLine.Name = "dgvKinsenLine"
         Me.dgvKinsenLine.ReadOnly = True
@@ -269,7 +269,7 @@ Partial Class FrmExportKinsen
     Friend WithEvents bsKinsenSekouJyuudan As System.Windows.Forms.BindingSource
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents ckbAllSelect As System.Windows.Forms.CheckBox
-    Friend WithEvents dgvKinsenLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvKinsenLine As PritaNex.DataGridView_Cust
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnExport As System.Windows.Forms.Button
     Friend WithEvents clmCheck As System.Windows.Forms.DataGridViewCheckBoxColumn

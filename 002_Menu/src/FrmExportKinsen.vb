@@ -220,7 +220,7 @@ Public Class FrmExportKinsen : Inherits Gslsn08.Win.Forms.Form_Cust : Implements
         Me.ckbAllSelect.Location = mypoint
     End Sub
 
-    Public Sub CheckChange()
+    Public Sub CheckChange() Implements ISelectItem.CheckChange
         If Me.dgvKinsenLine.RowCount = 0 Then
             Exit Sub
         End If
@@ -253,7 +253,7 @@ Public Class FrmExportKinsen : Inherits Gslsn08.Win.Forms.Form_Cust : Implements
 
     End Sub
 
-    Public Sub AllCheckChange()
+    Public Sub AllCheckChange() Implements ISelectItem.AllCheckChange
 
         ' With no rows, the header checkbox keeps whatever state it had.
         If Me.dgvKinsenLine.RowCount = 0 Then

@@ -56,7 +56,7 @@ Partial Class FrmExportPowerLine
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.gpbExportSelect = New System.Windows.Forms.GroupBox
         Me.ckbAllSelect = New System.Windows.Forms.CheckBox
-        Me.dgvPowerLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvPowerLine = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.tsmSelectedCheck = New System.Windows.Forms.ToolStripMenuItem
@@ -476,7 +476,7 @@ Partial Class FrmExportPowerLine
         Me.dgvPowerLine.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.clmCheck, Me.種別DataGridViewTextBoxColumn, Me.サイズDataGridViewTextBoxColumn})
         Me.dgvPowerLine.ContextMenuStrip = Me.ContextMenuStrip1
         Me.dgvPowerLine.DataSource = Me.bsPowerLine
-        Me.dgvPowerLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.CursorOff
+        Me.dgvPowerLine.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvPowerLine.Location = New System.Drawing.Point(8, 24)
         Me.dgvPowerLine.Name = "dgvPowerLine"
         Me.dgvPowerLine.RowHeadersWidth = 33
@@ -846,7 +846,7 @@ Partial Class FrmExportPowerLine
 
     End Sub
     Friend WithEvents gpbExportSelect As System.Windows.Forms.GroupBox
-    Friend WithEvents dgvPowerLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvPowerLine As PritaNex.DataGridView_Cust
     Friend WithEvents dsDataMainte As Menu.dsDataMainte
     Friend WithEvents bsPowerLine As System.Windows.Forms.BindingSource
     Friend WithEvents taPowerLine As Menu.dsDataMainteTableAdapters.PowerLineDataTableAdapter

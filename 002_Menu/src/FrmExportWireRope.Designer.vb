@@ -49,7 +49,7 @@ Partial Class FrmExportWireRope
         Me.lblSyubetsuValue = New System.Windows.Forms.Label
         Me.gpbExportSelect = New System.Windows.Forms.GroupBox
         Me.ckbAllSelect = New System.Windows.Forms.CheckBox
-        Me.dgvWireRope = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvWireRope = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.種別DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.線種DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn
@@ -592,7 +592,7 @@ Partial Class FrmExportWireRope
         Me.dgvWireRope.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.clmCheck, Me.種別DataGridViewTextBoxColumn, Me.線種DataGridViewTextBoxColumn, Me.径DataGridViewTextBoxColumn})
         Me.dgvWireRope.ContextMenuStrip = Me.ContextMenuStrip1
         Me.dgvWireRope.DataSource = Me.bsWireRope
-        Me.dgvWireRope.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.CELL_JUMP
+        Me.dgvWireRope.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvWireRope.Location = New System.Drawing.Point(8, 24)
         Me.dgvWireRope.Name = "dgvWireRope"
         Me.dgvWireRope.RowHeadersWidth = 33
@@ -724,7 +724,7 @@ Partial Class FrmExportWireRope
     Friend WithEvents lblSyubetsuValue As System.Windows.Forms.Label
     Friend WithEvents gpbExportSelect As System.Windows.Forms.GroupBox
     Friend WithEvents ckbAllSelect As System.Windows.Forms.CheckBox
-    Friend WithEvents dgvWireRope As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvWireRope As PritaNex.DataGridView_Cust
     Friend WithEvents dsDataMainte As Menu.dsDataMainte
     Friend WithEvents bsWireRope As System.Windows.Forms.BindingSource
     Friend WithEvents taWireRope As Menu.dsDataMainteTableAdapters.WireRopeDataTableAdapter

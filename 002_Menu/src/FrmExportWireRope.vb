@@ -407,11 +407,11 @@ Public Class FrmExportWireRope
             '次に、標準機能を使ってクラスを内部に持つコレクションをシリアライズ
             Select Case Gslsn08.Sys.FIOsn.SaveToBinaryFile(wiroeRopeSave, sfd)
 
-                Case Gslsn08.Sys.FIOsn.FileSOResult.OK
+                Case Gslsn08.Sys.FIOsn.FileSOResult.Success
                     Gslsn08.Win.Forms.MessageBoxCust.Show( _
                     "選択項目のエクスポートが完了しました。", "エクスポートの完了", _
                     MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Case Gslsn08.Sys.FIOsn.FileSOResult.NG
+                Case Gslsn08.Sys.FIOsn.FileSOResult.Failed
                     Gslsn08.Win.Forms.MessageBoxCust.Show( _
                     "エクスポートに失敗しました。", "エクスポート失敗", _
                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

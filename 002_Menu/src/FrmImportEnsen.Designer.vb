@@ -37,7 +37,7 @@ Partial Class FrmImportEnsen
         Me.tsmLineView = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmEdit = New System.Windows.Forms.ToolStripMenuItem
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.dgvEnsenLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvEnsenLine = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.LineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.clmBikou = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -183,7 +183,7 @@ Partial Class FrmImportEnsen
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvEnsenLine.DefaultCellStyle = DataGridViewCellStyle3
-        Me.dgvEnsenLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.CellSelect
+        Me.dgvEnsenLine.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvEnsenLine.Location = New System.Drawing.Point(8, 67)
         Me.dgvEnsenLine.Name = "dgvEnsenLine"
         Me.dgvEnsenLine.ReadOnly = True
@@ -308,7 +308,7 @@ Partial Class FrmImportEnsen
     Friend WithEvents dsDataMainte As Menu.dsDataMainte
     Friend WithEvents taEnsenSekouMaster As Menu.dsDataMainteTableAdapters.EnsenSekouMasterTableAdapter
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents dgvEnsenLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvEnsenLine As PritaNex.DataGridView_Cust
     Friend WithEvents bsEnsenSekouTettou As System.Windows.Forms.BindingSource
     Friend WithEvents bsEnsenSekouJyuudan As System.Windows.Forms.BindingSource
     Friend WithEvents taEnsenSekou As Menu.dsDataMainteTableAdapters.EnsenSekouTableAdapter

@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 Imports Gslsn08.Win.Forms
-Imports Gslsn08.Win.Forms.DataGridView_Cust
+Imports PritaNex.DataGridView_Cust
 ''' <summary>
 ''' Lists the lines in a save file, marks those already in EnsenSekouMaster by name and control
 ''' code, and imports the checked ones with their line rows in one transaction.
@@ -664,7 +664,7 @@ EndRoutine:
 #Region "チェックボックス操作"
 
     ''' <summary>全選択ボックスに論理的に（プログラム的に）チェックを加えた場合</summary>
-    Public Sub CheckChange()
+    Public Sub CheckChange() Implements ISelectItem.CheckChange
         If dgvEnsenLine.RowCount = 0 Then   '全行数が０なら処理を抜ける
             Exit Sub
         Else
@@ -703,7 +703,7 @@ EndRoutine:
 
     ''' <summary>全選択ボックスの状態を整える作業(PublicSub)</summary>
     ''' <remarks>この作業は全レコードの変化のたびに行われる</remarks>
-    Public Sub AllCheckChange()
+    Public Sub AllCheckChange() Implements ISelectItem.AllCheckChange
         ' An empty grid leaves the header box unchanged.
         If dgvEnsenLine.RowCount = 0 Then Exit Sub
 

@@ -26,7 +26,7 @@ Partial Class FrmImportEnsenEdit
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnOK = New System.Windows.Forms.Button
         Me.gpbLineName = New System.Windows.Forms.GroupBox
-        Me.txtLineName = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtLineName = New PritaNex.TextBox_Cust
         Me.dsDataMainte = New Menu.dsDataMainte
         Me.bsEnsenSekouMasterImport = New System.Windows.Forms.BindingSource(Me.components)
         Me.gpbLineName.SuspendLayout()
@@ -118,7 +118,7 @@ Partial Class FrmImportEnsenEdit
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents gpbLineName As System.Windows.Forms.GroupBox
-    Friend WithEvents txtLineName As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtLineName As PritaNex.TextBox_Cust
     Friend WithEvents dsDataMainte As Menu.dsDataMainte
     Friend WithEvents bsEnsenSekouMasterImport As System.Windows.Forms.BindingSource
 End Class

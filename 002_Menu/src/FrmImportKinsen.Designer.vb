@@ -30,7 +30,7 @@ Partial Class FrmImportKinsen
         Dim Label1 As System.Windows.Forms.Label
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.ckbAllSelect = New System.Windows.Forms.CheckBox
-        Me.dgvKinsenLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvKinsenLine = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.LineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.clmBikou = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -128,7 +128,7 @@ Partial Class FrmImportKinsen
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvKinsenLine.DefaultCellStyle = DataGridViewCellStyle3
-        Me.dgvKinsenLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.Border_Focus
+        Me.dgvKinsenLine.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvKinsenLine.Location = New System.Drawing.Point(8, 67)
         Me.dgvKinsenLine.Name = "dgvKinsenLine"
         Me.dgvKinsenLine.ReadOnly = True
@@ -299,7 +299,7 @@ Partial Class FrmImportKinsen
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents ckbAllSelect As System.Windows.Forms.CheckBox
-    Friend WithEvents dgvKinsenLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvKinsenLine As PritaNex.DataGridView_Cust
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnImport As System.Windows.Forms.Button
     Friend WithEvents dsDataMainte As Menu.dsDataMainte

@@ -23,7 +23,7 @@ Partial Class FrmImportKinsenEdit
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.txtLineName = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtLineName = New PritaNex.TextBox_Cust
         Me.dsDataMainte = New Menu.dsDataMainte
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnOK = New System.Windows.Forms.Button
@@ -115,7 +115,7 @@ Partial Class FrmImportKinsenEdit
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents txtLineName As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtLineName As PritaNex.TextBox_Cust
     Friend WithEvents dsDataMainte As Menu.dsDataMainte
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnOK As System.Windows.Forms.Button

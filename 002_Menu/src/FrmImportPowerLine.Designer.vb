@@ -79,7 +79,7 @@ Partial Class FrmImportPowerLine
         Me.ckbAllSelect = New System.Windows.Forms.CheckBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.gpbImportSelect = New System.Windows.Forms.GroupBox
-        Me.dgvPowerLine = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvPowerLine = New PritaNex.DataGridView_Cust
         Me.clmCheck = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.種別DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.サイズDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -792,7 +792,7 @@ Partial Class FrmImportPowerLine
         Me.dgvPowerLine.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.clmCheck, Me.種別DataGridViewTextBoxColumn, Me.サイズDataGridViewTextBoxColumn, Me.BikouDataGridViewTextBoxColumn})
         Me.dgvPowerLine.ContextMenuStrip = Me.ContextMenuStrip1
         Me.dgvPowerLine.DataSource = Me.bsPowerLineImportData
-        Me.dgvPowerLine.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.AllChilds
+        Me.dgvPowerLine.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvPowerLine.Location = New System.Drawing.Point(8, 55)
         Me.dgvPowerLine.Name = "dgvPowerLine"
         Me.dgvPowerLine.RowHeadersWidth = 40
@@ -901,7 +901,7 @@ Partial Class FrmImportPowerLine
     Friend WithEvents taPowerLine As Menu.dsDataMainteTableAdapters.PowerLineDataTableAdapter
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents gpbImportSelect As System.Windows.Forms.GroupBox
-    Friend WithEvents dgvPowerLine As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvPowerLine As PritaNex.DataGridView_Cust
     Friend WithEvents bsPowerLineImportData As System.Windows.Forms.BindingSource
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents btnNext As System.Windows.Forms.Button

@@ -25,7 +25,7 @@ Partial Class FrmImportPowerLineEdit
         Me.components = New System.ComponentModel.Container
         Me.dsDataMainte = New dsDataMainte
         Me.bsPowerLineImportData = New System.Windows.Forms.BindingSource(Me.components)
-        Me.txtSyubetsu = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtSyubetsu = New PritaNex.TextBox_Cust
         Me.gpbSyubetsu = New System.Windows.Forms.GroupBox
         Me.btnOK = New System.Windows.Forms.Button
         Me.btnCancel = New System.Windows.Forms.Button
@@ -111,7 +111,7 @@ Partial Class FrmImportPowerLineEdit
     End Sub
     Friend WithEvents dsDataMainte As dsDataMainte
     Friend WithEvents bsPowerLineImportData As System.Windows.Forms.BindingSource
-    Friend WithEvents txtSyubetsu As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtSyubetsu As PritaNex.TextBox_Cust
     Friend WithEvents gpbSyubetsu As System.Windows.Forms.GroupBox
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button

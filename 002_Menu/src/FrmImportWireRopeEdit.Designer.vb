@@ -26,7 +26,7 @@ Partial Class FrmImportWireRopeEdit
         Me.dsDataMainte = New Menu.dsDataMainte()
         Me.btnOK = New System.Windows.Forms.Button()
         Me.gpbSyubetsu = New System.Windows.Forms.GroupBox()
-        Me.txtSyubetsu = New Gslsn08.Win.Forms.TextBox_Cust()
+        Me.txtSyubetsu = New PritaNex.TextBox_Cust()
         Me.bsWireRopeImportData = New System.Windows.Forms.BindingSource(Me.components)
         Me.btnCancel = New System.Windows.Forms.Button()
         CType(Me.dsDataMainte, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -112,7 +112,7 @@ Partial Class FrmImportWireRopeEdit
     Friend WithEvents dsDataMainte As dsDataMainte
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents gpbSyubetsu As System.Windows.Forms.GroupBox
-    Friend WithEvents txtSyubetsu As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtSyubetsu As PritaNex.TextBox_Cust
     Friend WithEvents bsWireRopeImportData As System.Windows.Forms.BindingSource
     Friend WithEvents btnCancel As System.Windows.Forms.Button
 End Class

@@ -653,7 +653,7 @@ Partial Class FrmKinsenLineView
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvTettou.DefaultCellStyle = DataGridViewCellStyle2
-        Me.dgvTettou.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeaveEnter
+        Me.dgvTettou.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvTettou.Location = New System.Drawing.Point(7, 40)
         Me.dgvTettou.MultiSelect = False
         Me.dgvTettou.Name = "dgvTettou"
@@ -911,7 +911,7 @@ Partial Class FrmKinsenLineView
         DataGridViewCellStyle24.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle24.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvJyuudan.DefaultCellStyle = DataGridViewCellStyle24
-        Me.dgvJyuudan.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeaveEnter
+        Me.dgvJyuudan.EnterFocus = PritaNex.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvJyuudan.Location = New System.Drawing.Point(6, 50)
         Me.dgvJyuudan.MultiSelect = False
         Me.dgvJyuudan.Name = "dgvJyuudan"

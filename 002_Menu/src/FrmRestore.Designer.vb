@@ -26,19 +26,19 @@ Partial Class FrmRestore
         Me.gpbWireRope = New System.Windows.Forms.GroupBox
         Me.btnWireRopeClear = New System.Windows.Forms.Button
         Me.btnWireRopeReference = New System.Windows.Forms.Button
-        Me.txtWireRopeReference = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtWireRopeReference = New PritaNex.TextBox_Cust
         Me.gpbPowerLine = New System.Windows.Forms.GroupBox
         Me.btnPowerLineClear = New System.Windows.Forms.Button
         Me.btnPowerLineReference = New System.Windows.Forms.Button
-        Me.txtPowerLineReference = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtPowerLineReference = New PritaNex.TextBox_Cust
         Me.gpbEnsen = New System.Windows.Forms.GroupBox
         Me.btnEnsenClear = New System.Windows.Forms.Button
         Me.btnEnsenReference = New System.Windows.Forms.Button
-        Me.txtEnsenReference = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtEnsenReference = New PritaNex.TextBox_Cust
         Me.gpbKinsen = New System.Windows.Forms.GroupBox
         Me.btnKinsenClear = New System.Windows.Forms.Button
         Me.btnKinsenReference = New System.Windows.Forms.Button
-        Me.txtKinsenReference = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtKinsenReference = New PritaNex.TextBox_Cust
         Me.btnRestore = New System.Windows.Forms.Button
         Me.btnStop = New System.Windows.Forms.Button
         Me.dsDataMainte = New Menu.dsDataMainte
@@ -309,14 +309,14 @@ Partial Class FrmRestore
     End Sub
     Friend WithEvents gpbWireRope As System.Windows.Forms.GroupBox
     Friend WithEvents gpbPowerLine As System.Windows.Forms.GroupBox
-    Friend WithEvents txtWireRopeReference As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtWireRopeReference As PritaNex.TextBox_Cust
     Friend WithEvents gpbEnsen As System.Windows.Forms.GroupBox
     Friend WithEvents gpbKinsen As System.Windows.Forms.GroupBox
     Friend WithEvents btnWireRopeReference As System.Windows.Forms.Button
     Friend WithEvents btnPowerLineReference As System.Windows.Forms.Button
-    Friend WithEvents txtPowerLineReference As Gslsn08.Win.Forms.TextBox_Cust
-    Friend WithEvents txtEnsenReference As Gslsn08.Win.Forms.TextBox_Cust
-    Friend WithEvents txtKinsenReference As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtPowerLineReference As PritaNex.TextBox_Cust
+    Friend WithEvents txtEnsenReference As PritaNex.TextBox_Cust
+    Friend WithEvents txtKinsenReference As PritaNex.TextBox_Cust
     Friend WithEvents btnEnsenReference As System.Windows.Forms.Button
     Friend WithEvents btnKinsenReference As System.Windows.Forms.Button
     Friend WithEvents btnRestore As System.Windows.Forms.Button

@@ -1,0 +1,2 @@
+'フォームを動かすテストは一つずつ走らせる
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
