@@ -222,6 +222,8 @@ Module mod2
     ''' </summary>
     Public ReadOnly _CnWireName As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + WireMdbPath
     Public ReadOnly _CnPowerLineName As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + PLMdbPath
+    Public ReadOnly _CnEnsenSekouName As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + EnsenSekouMdbPath
+    Public ReadOnly _CnKinsenSekouName As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + KinsenSekouMdbPath
 
 
 End Module
