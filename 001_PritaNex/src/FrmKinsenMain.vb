@@ -381,6 +381,9 @@ Public Class FrmKinsenMain
 
 
         If dgv.CurrentCell Is Nothing Then Exit Sub
+        ' Mono sets the current cell before RowEnter when a grid is bound. Until both grids hold
+        ' the same rows, the other grid has no matching row to move to.
+        If dgvTettou.RowCount <> dgvJyuudan.RowCount Then Exit Sub
 
         ' dgv.Enabled reads False while its SplitContainer panel is disabled. Only the grid in the
         ' active mode therefore drives the other.

@@ -60,6 +60,7 @@ Namespace Viewer
         End Property
 
         Private Sub ShowTools()
+            If Toolbar Is Nothing Then Return
             _strip.Items.Clear()
             _strip.Font = Toolbar.Font
             For Each t As Toolbar.Tool In Toolbar.Tools

@@ -1,27 +1,187 @@
 Imports PritaNex
 Imports Xunit
 
+''' <summary>The 緊線施工 jobs, run from FrmKinsenTop as a user runs them.</summary>
 Public Class KinsenTests
 
+    Private Const Kinsen As String = Databases.Dir & "KinsenSekou.mdb"
+
+    ''' <summary>A saved line with three towers and its two spans.</summary>
+    Private Shared Sub SeedLine(ByVal name As String, ByVal code As String)
+        Databases.Execute(Kinsen, "INSERT INTO Master (LineName, ControlCode) VALUES (?, ?)", name, code)
+        For i As Integer = 1 To 3
+            Databases.Execute(Kinsen, "INSERT INTO KinsenSekou (No, TettouNo, L1, L2, L3, L4, L5, L6, L7, e, B1, B2, B3, gaishi, curve, Shita1, Shita2, I1, I2, NoToNo, S, H, ControlCode) " &
+                              "VALUES (?, ?, ?, 0, 0, 0, ?, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, ?, ?, ?, ?)",
+                              i, "T" & i, 10 + i, 10 + i, If(i = 1, "", "T" & (i - 1) & "～T" & i), If(i = 1, "", (100 * i).ToString("0.0")), "0.0", code)
+        Next
+    End Sub
+
+    Private Shared Function Towers(ByVal name As String) As DataTable
+        Return Databases.Query(Kinsen, "SELECT k.* FROM KinsenSekou k JOIN Master m ON m.ControlCode = k.ControlCode WHERE m.LineName = '" & name & "' ORDER BY k.No")
+    End Function
+
+    Private Shared Function Column(ByVal dt As DataTable, ByVal name As String) As String()
+        Return dt.Rows.Cast(Of DataRow).Select(Function(r) r(name).ToString()).ToArray()
+    End Function
+
+    Private Shared Function Listed(ByVal top As FrmKinsenTop) As String()
+        Return top.lbxLineName.Items.Cast(Of Object).Select(Function(i) top.lbxLineName.GetItemText(i)).ToArray()
+    End Function
+
+    ''' <summary>Shows FrmKinsenTop while the replies answer what it opens.</summary>
+    Private Shared Function RunTop(ByVal ParamArray replies() As Object) As Answers
+        Dim a As New Answers(replies)
+        Using a
+            Using top As New FrmKinsenTop
+                top.ShowDialog()
+            End Using
+        End Using
+        Return a
+    End Function
+
     <Fact>
-    Public Sub TopListsTheLines()
+    Public Sub NewLineIsSaved()
         Using w As New WorkDir
             Databases.Make()
-            Databases.Execute(Databases.Dir & "KinsenSekou.mdb", "INSERT INTO Master (LineName, ControlCode) VALUES ('線A', 'C1'), ('線B', 'C2')")
-            Dim names As New List(Of String)
-            Using a As New Answers(Sub(f As Form)
-                                       Dim top As FrmKinsenTop = CType(f, FrmKinsenTop)
-                                       For Each item As Object In top.lbxLineName.Items
-                                           names.Add(top.lbxLineName.GetItemText(item))
-                                       Next
-                                       top.btnClose.PerformClick()
-                                   End Sub)
-                Using top As New FrmKinsenTop
-                    top.ShowDialog()
-                End Using
-            End Using
-            Assert.Equal({"線A", "線B"}, names)
+            Dim names() As String = Nothing
+            Dim a As Answers = RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.btnNewEntry.PerformClick()
+                    names = Listed(top)
+                    top.btnClose.PerformClick()
+                End Sub,
+                Sub(dlg As DlgInput)
+                    dlg.txtInputValue.Text = "3"
+                    dlg.btnOk.PerformClick()
+                End Sub,
+                Sub(main As FrmKinsenMain)
+                    main.txtLineName.Text = "線A"
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 0, "１")
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 1, "2")
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 2, "3A")
+                    Grid.Type(main.dgvTettou, "L1(ｍ)", 0, "12.34")
+                    Grid.Type(main.dgvTettou, "L2(ｍ)", 0, "5")
+                    main.btnDecide.PerformClick()
+                    Grid.Type(main.dgvJyuudan, "S(ｍ)", 1, "100")
+                    Grid.Type(main.dgvJyuudan, "S(ｍ)", 2, "150.5")
+                    Grid.Type(main.dgvJyuudan, "H(ｍ)", 2, "-5")
+                    main.btnEntry.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.OK, DialogResult.Yes, DialogResult.OK)
+            Assert.Equal({"小数点以下は1桁までです。" & Environment.NewLine & "小数点【第2位】以下は切り捨てられます。", "保存処理を行いますか？", "保存が完了しました。"}, a.Messages)
+            Assert.Equal({"線A"}, names)
+            Dim rows As DataTable = Towers("線A")
+            Assert.Equal({"1", "2", "3A"}, Column(rows, "TettouNo"))
+            Assert.Equal({"12.3", "0", "0"}, Column(rows, "L1"))
+            Assert.Equal({"17.3", "0", "0"}, Column(rows, "L5"))
+            Assert.Equal({"～", "1～2", "2～3A"}, Column(rows, "NoToNo"))
+            Assert.Equal({"", "100.0", "150.5"}, Column(rows, "S"))
+            Assert.Equal({"0.0", "0.0", "-5.0"}, Column(rows, "H"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LineReopensWithItsValuesAndIsChanged()
+        Using w As New WorkDir
+            Databases.Make()
+            SeedLine("線A", "C1")
+            SeedLine("線B", "C2")
+            Dim shown() As String = Nothing
+            Dim names() As String = Nothing
+            RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.lbxLineName.SelectedIndex = 1
+                    top.btnChange.PerformClick()
+                    names = Listed(top)
+                    top.btnClose.PerformClick()
+                End Sub,
+                Sub(main As FrmKinsenMain)
+                    shown = {main.txtLineName.Text, main.dgvTettou("鉄塔番号", 2).Value.ToString(), main.dgvTettou("L1(ｍ)", 2).Value.ToString(),
+                             main.dgvJyuudan("鉄塔～鉄塔", 2).Value.ToString(), main.dgvJyuudan("S(ｍ)", 2).Value.ToString()}
+                    main.txtLineName.Text = "線C"
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 2, "T9")
+                    Grid.Type(main.dgvTettou, "L1(ｍ)", 0, "20")
+                    main.btnDecide.PerformClick()
+                    Grid.Type(main.dgvJyuudan, "S(ｍ)", 1, "250")
+                    main.btnEntry.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.Yes, DialogResult.OK)
+            Assert.Equal({"線B", "T3", "13", "T2～T3", "300.0"}, shown)
+            Assert.Equal({"線A", "線C"}, names)
+            Dim rows As DataTable = Towers("線C")
+            Assert.Equal({"T1", "T2", "T9"}, Column(rows, "TettouNo"))
+            Assert.Equal({"20", "12", "13"}, Column(rows, "L1"))
+            Assert.Equal({"", "T1～T2", "T2～T9"}, Column(rows, "NoToNo"))
+            Assert.Equal({"", "250.0", "300.0"}, Column(rows, "S"))
+            Assert.Equal({"T1", "T2", "T3"}, Column(Towers("線A"), "TettouNo"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LineIsDeleted()
+        Using w As New WorkDir
+            Databases.Make()
+            SeedLine("線A", "C1")
+            SeedLine("線B", "C2")
+            Dim names() As String = Nothing
+            Dim a As Answers = RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.lbxLineName.SelectedIndex = 0
+                    top.btnRemove.PerformClick()
+                    names = Listed(top)
+                    top.btnClose.PerformClick()
+                End Sub,
+                DialogResult.Yes, DialogResult.OK)
+            Assert.Equal({"線路データ【線A】を削除してもよろしいですか？", "線路データ【線A】を削除しました。"}, a.Messages)
+            Assert.Equal({"線B"}, names)
+            Assert.Equal(0, Towers("線A").Rows.Count)
+            Assert.Equal(0, Databases.Query(Kinsen, "SELECT * FROM KinsenSekou WHERE ControlCode = 'C1'").Rows.Count)
+            Assert.Equal(3, Towers("線B").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReportIsPreviewedAndSavedAsPdf()
+        Using w As New WorkDir
+            Databases.Make()
+            SeedLine("線A", "C1")
+            Dim pdf As String = IO.Path.Combine(w.Path, "report.pdf")
+            Dim preview As String = Nothing
+            RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.lbxLineName.SelectedIndex = 0
+                    top.btnChange.PerformClick()
+                    top.btnClose.PerformClick()
+                End Sub,
+                Sub(main As FrmKinsenMain)
+                    main.btnPrint.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.Yes,
+                Sub(report As FrmReport)
+                    preview = String.Join(" ", report.Viewer1.Document.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text))
+                    Dim strip As ToolStrip = report.Viewer1.Controls.OfType(Of ToolStrip)().Single()
+                    strip.Items.Cast(Of ToolStripItem)().Single(Function(b) b.Text = "PDFの保存").PerformClick()
+                    report.Close()
+                End Sub,
+                pdf, DialogResult.OK)
+            Assert.Contains("線A", preview)
+            Assert.Contains("T2～T3", preview)
+            Dim text As String = PdfText(pdf)
+            For Each value As String In {"緊線施工データ", "線A", "3基", "T1", "T3", "12.0", "T2～T3", "300.0", "+0.0"}
+                Assert.Contains(value, text)
+            Next
+        End Using
+    End Sub
+
+    Private Shared Function PdfText(ByVal file As String) As String
+        Using p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return text
+        End Using
+    End Function
 
 End Class

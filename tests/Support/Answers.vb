@@ -15,7 +15,7 @@ Public NotInheritable Class Answers
     Private ReadOnly _replies As New Queue(Of Object)
     Private ReadOnly _answered As New HashSet(Of Form)
     Private ReadOnly _clock As Stopwatch = Stopwatch.StartNew()
-    Private WithEvents _timer As New Timer With {.Interval = 40}
+    Private ReadOnly _timers As New Stack(Of Timer)
     Private _failure As Exception
 
     Public ReadOnly Messages As New List(Of String)
@@ -24,15 +24,30 @@ Public NotInheritable Class Answers
         For Each r As Object In replies
             _replies.Enqueue(r)
         Next
-        _timer.Start()
+        StartTimer()
     End Sub
 
-    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+    'タイマーは自分の Tick の中では再び動かないので、応答ごとに次のタイマーを動かす
+    Private Sub StartTimer()
+        Dim t As New Timer With {.Interval = 40}
+        AddHandler t.Tick, AddressOf Tick
+        _timers.Push(t)
+        t.Start()
+    End Sub
+
+    Private Sub StopTimer()
+        Dim t As Timer = _timers.Pop()
+        t.Stop()
+        t.Dispose()
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If _failure Is Nothing AndAlso _clock.Elapsed.TotalSeconds > 60 Then _failure = New TimeoutException("画面が閉じません: " & String.Join(", ", Messages))
         If _failure IsNot Nothing Then
+            'キャンセルで閉じる(閉じる前の確認もキャンセルで答える)
             For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
                 f.DialogResult = DialogResult.Cancel
-                f.Dispose()
+                f.Close()
             Next
             Return
         End If
@@ -40,10 +55,13 @@ Public NotInheritable Class Answers
             If Not f.Visible OrElse _answered.Contains(f) Then Continue For
             _answered.Add(f)
             Dim reply As Object = If(_replies.Count > 0, _replies.Dequeue(), Nothing)
+            StartTimer()
             Try
                 Answer(f, reply)
             Catch ex As Exception
-                _failure = ex
+                If _failure Is Nothing Then _failure = ex
+            Finally
+                StopTimer()
             End Try
         Next
     End Sub
@@ -68,7 +86,7 @@ Public NotInheritable Class Answers
             Try
                 act.DynamicInvoke(f)
             Catch ex As TargetInvocationException
-                Throw ex.InnerException
+                Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
             End Try
         End If
     End Sub
@@ -79,8 +97,9 @@ Public NotInheritable Class Answers
 
     ''' <summary>Stops answering; throws what failed, if anything did.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        _timer.Stop()
-        _timer.Dispose()
+        While _timers.Count > 0
+            StopTimer()
+        End While
         If _failure IsNot Nothing Then Throw New Exception("画面の操作に失敗しました。", _failure)
     End Sub
 

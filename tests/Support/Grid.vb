@@ -1,0 +1,14 @@
+''' <summary>Typing into grid cells as a user does, so that the grid's own events run.</summary>
+Public Module Grid
+
+    ''' <summary>Selects the cell, types the text into its editor and ends the edit.</summary>
+    Public Sub Type(ByVal dgv As DataGridView, ByVal column As String, ByVal row As Integer, ByVal text As String)
+        dgv.Focus()
+        dgv.CurrentCell = dgv(column, row)
+        dgv.BeginEdit(True)
+        dgv.EditingControl.Text = text
+        dgv.NotifyCurrentCellDirty(True)
+        dgv.EndEdit()
+    End Sub
+
+End Module
