@@ -458,3 +458,24 @@ Partial Public Class DataGridView_Cust
     End Sub
 
 End Class
+
+''' <summary>
+''' A combo box cell that Mono can commit. Mono parses the text the cell shows as the value itself,
+''' which fails where the column shows one member of its DataSource and stores another; here the
+''' text becomes the value of the item that shows it.
+''' </summary>
+Public Class ComboBoxCell_Cust
+    Inherits DataGridViewComboBoxCell
+
+    Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, _
+                                                  ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+        Dim dt As DataTable = TryCast(Me.DataSource, DataTable)
+        If dt IsNot Nothing Then
+            For Each r As DataRow In dt.Rows
+                If r(Me.DisplayMember).ToString = Convert.ToString(formattedValue) Then Return r(Me.ValueMember)
+            Next
+        End If
+        Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+End Class

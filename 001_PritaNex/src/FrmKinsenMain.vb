@@ -638,7 +638,7 @@ Public Class FrmKinsenMain
             End If
         Next
 
-        Dim dgvCmbC As New DataGridViewComboBoxColumn
+        Dim dgvCmbC As New DataGridViewComboBoxColumn With {.CellTemplate = New ComboBoxCell_Cust}
 
         Dim dta As New DataTable
         dta.Columns.Add("Type", GetType(String))
@@ -672,7 +672,7 @@ Public Class FrmKinsenMain
             End If
         Next
 
-        Dim dgvCmbC As New DataGridViewComboBoxColumn
+        Dim dgvCmbC As New DataGridViewComboBoxColumn With {.CellTemplate = New ComboBoxCell_Cust}
 
         Dim dta As New DataTable
         dta.Columns.Add("Type", GetType(String))

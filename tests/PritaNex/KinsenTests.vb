@@ -143,6 +143,40 @@ Public Class KinsenTests
     End Sub
 
     <Fact>
+    Public Sub UnsavedEditsAreUndoneAndTheFigureIsShown()
+        Using w As New WorkDir
+            Databases.Make()
+            SeedLine("線A", "C1")
+            Dim edited As String = Nothing
+            Dim undone As String = Nothing
+            Dim figure As Image = Nothing
+            RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.lbxLineName.SelectedIndex = 0
+                    top.btnChange.PerformClick()
+                    top.btnClose.PerformClick()
+                End Sub,
+                Sub(main As FrmKinsenMain)
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 1, "T7")
+                    edited = main.dgvJyuudan("鉄塔～鉄塔", 2).Value.ToString()
+                    main.btnDgvReset.PerformClick()
+                    undone = main.dgvTettou("鉄塔番号", 1).Value.ToString()
+                    main.btnJyoukenZu01.PerformClick()
+                End Sub,
+                DialogResult.Yes, DialogResult.OK,
+                Sub(dlg As DlgTettouJyoukenZu)
+                    figure = dlg.PictureBox1.Image
+                    Dim main As FrmKinsenMain = CType(dlg.Owner, FrmKinsenMain)
+                    dlg.btnClose.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub)
+            Assert.Equal("T7～T3", edited)
+            Assert.Equal("T2", undone)
+            Assert.NotNull(figure)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReportIsPreviewedAndSavedAsPdf()
         Using w As New WorkDir
             Databases.Make()
@@ -173,6 +207,159 @@ Public Class KinsenTests
             For Each value As String In {"緊線施工データ", "線A", "3基", "T1", "T3", "12.0", "T2～T3", "300.0", "+0.0"}
                 Assert.Contains(value, text)
             Next
+        End Using
+    End Sub
+
+    ''' <summary>Opens a new line of the given tower count and runs the action on it.</summary>
+    Private Shared Function NewLine(ByVal count As String, ByVal edit As Action(Of FrmKinsenMain), ByVal ParamArray replies() As Object) As Answers
+        Return RunTop({CObj(Sub(top As FrmKinsenTop)
+                                top.btnNewEntry.PerformClick()
+                                top.btnClose.PerformClick()
+                            End Sub),
+                       Sub(dlg As DlgInput)
+                           dlg.txtInputValue.Text = count
+                           dlg.btnOk.PerformClick()
+                       End Sub,
+                       Sub(main As FrmKinsenMain) edit(main)}.Concat(replies).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub TowerCountIsAskedWithinItsRange()
+        Using w As New WorkDir
+            Databases.Make()
+            Dim a As Answers = RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.btnNewEntry.PerformClick()
+                    top.btnClose.PerformClick()
+                End Sub,
+                Sub(dlg As DlgInput)
+                    dlg.btnOk.PerformClick()
+                    dlg.txtInputValue.Text = "1"
+                    dlg.btnOk.PerformClick()
+                    dlg.txtInputValue.Text = "1000"
+                    dlg.btnOk.PerformClick()
+                    dlg.btnCancel.PerformClick()
+                    dlg.btnCancel.PerformClick()
+                End Sub,
+                DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
+            Assert.Equal({"鉄塔数を入力してください。", "入力値が範囲外です。範囲:2～999", "入力値が範囲外です。範囲:2～999",
+                          "新規登録を中止してもよろしいですか？", "新規登録を中止してもよろしいですか？"}, a.Messages)
+            Assert.Equal(0, Databases.Query(Kinsen, "SELECT * FROM Master").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveChecksTheLineBeforeWriting()
+        Using w As New WorkDir
+            Databases.Make()
+            SeedLine("線B", "C2")
+            Dim a As Answers = NewLine("3",
+                Sub(main As FrmKinsenMain)
+                    main.btnEntry.PerformClick()
+                    main.txtLineName.Text = "線B"
+                    main.btnEntry.PerformClick()
+                    main.txtLineName.Text = "線A"
+                    main.btnEntry.PerformClick()
+                    For i As Integer = 0 To 2
+                        Grid.Type(main.dgvTettou, "鉄塔番号", i, "N" & i)
+                    Next
+                    Grid.Type(main.dgvTettou, "θ(°)", 1, "10")
+                    main.btnEntry.PerformClick()
+                    Grid.Type(main.dgvTettou, "＃", 1, "R")
+                    main.btnEntry.PerformClick()
+                    main.btnClose.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
+            Assert.Equal({"線路名が未入力です。線路名を入力してください。",
+                          "入力されている線路名は既に保存されています。" & Environment.NewLine & "異なる線路名を入力してください。",
+                          "【1行目】の鉄塔番号が未入力です。",
+                          "【2行目】のカーブ方向が未選択です。",
+                          "縦断条件の【2行目の「S(ｍ)」】に未入力の項目が存在します。",
+                          "現在の内容は編集後、保存されていません。" & Environment.NewLine & "このまま終了してもよろしいですか？",
+                          "現在の内容は編集後、保存されていません。" & Environment.NewLine & "このまま終了してもよろしいですか？"}, a.Messages)
+            Assert.Equal(0, Towers("線A").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CellsKeepTheirRangesAndLockWeightsOfSuspensionTowers()
+        Using w As New WorkDir
+            Databases.Make()
+            Dim cells() As Object = Nothing
+            Dim a As Answers = NewLine("2",
+                Sub(main As FrmKinsenMain)
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 0, "1")
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 1, "2")
+                    Grid.Type(main.dgvTettou, "L1(ｍ)", 0, "40.1")
+                    Grid.Type(main.dgvTettou, "e(ｍ)", 0, "-9")
+                    Grid.Type(main.dgvTettou, "I1(kg)", 1, "700")
+                    Grid.Type(main.dgvTettou, "＊", 1, "懸垂")
+                    main.btnDecide.PerformClick()
+                    Grid.Type(main.dgvJyuudan, "S(ｍ)", 1, "9.9")
+                    Grid.Type(main.dgvJyuudan, "H(ｍ)", 1, "-500")
+                    cells = {main.dgvTettou("L1(ｍ)", 0).Value, main.dgvTettou("e(ｍ)", 0).Value, main.dgvTettou("I1(kg)", 1).Value,
+                             main.dgvTettou("I1(kg)", 1).ReadOnly, main.dgvJyuudan("S(ｍ)", 1).Value, main.dgvJyuudan("H(ｍ)", 1).Value}
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.OK, DialogResult.OK, DialogResult.Yes)
+            Assert.Equal({"入力値が範囲外です。範囲:0.0～40.0", "入力値が範囲外です。範囲:10.0～2000.0",
+                          "現在の内容は編集後、保存されていません。" & Environment.NewLine & "このまま終了してもよろしいですか？"}, a.Messages)
+            Assert.Equal({CObj(0D), -9D, 0D, True, "", "-500.0"}, cells)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TowerCountStaysBetweenTwoAndTheLimit()
+        Using w As New WorkDir
+            Databases.Make()
+            Dim a As Answers = NewLine("2",
+                Sub(main As FrmKinsenMain)
+                    main.btnRowDelete.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub)
+            Dim b As Answers = NewLine("999",
+                Sub(main As FrmKinsenMain)
+                    main.btnRowAdd.PerformClick()
+                    main.btnRowInsert.PerformClick()
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.OK, DialogResult.OK, DialogResult.Yes)
+            Assert.Equal({"鉄塔を２基より少なくすることはできません。",
+                          "現在の内容は編集後、保存されていません。" & Environment.NewLine & "このまま終了してもよろしいですか？"}, a.Messages)
+            Assert.Equal({"登録可能な鉄塔数は【999 基】までです。", "登録可能な鉄塔数は【999 基】までです。",
+                          "現在の内容は編集後、保存されていません。" & Environment.NewLine & "このまま終了してもよろしいですか？"}, b.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpansFollowInsertedAndDeletedTowers()
+        Using w As New WorkDir
+            Databases.Make()
+            SeedLine("線A", "C1")
+            Dim afterInsert() As String = Nothing
+            Dim afterDelete() As String = Nothing
+            Dim spans As Func(Of FrmKinsenMain, String()) =
+                Function(m) m.dgvTettou.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("No").Value.ToString() & ":" & m.dgvJyuudan("鉄塔～鉄塔", r.Index).Value.ToString()).ToArray()
+            RunTop(
+                Sub(top As FrmKinsenTop)
+                    top.lbxLineName.SelectedIndex = 0
+                    top.btnChange.PerformClick()
+                    top.btnClose.PerformClick()
+                End Sub,
+                Sub(main As FrmKinsenMain)
+                    main.dgvTettou.CurrentCell = main.dgvTettou("鉄塔番号", 1)
+                    main.btnRowInsert.PerformClick()
+                    Grid.Type(main.dgvTettou, "鉄塔番号", 1, "TX")
+                    afterInsert = spans(main)
+                    main.dgvTettou.CurrentCell = main.dgvTettou("鉄塔番号", 2)
+                    main.btnRowDelete.PerformClick()
+                    afterDelete = spans(main)
+                    main.btnClose.PerformClick()
+                End Sub,
+                DialogResult.Yes, DialogResult.Yes)
+            Assert.Equal({"1:", "2:T1～TX", "3:TX～T2", "4:T2～T3"}, afterInsert)
+            Assert.Equal({"1:", "2:T1～TX", "3:TX～T3"}, afterDelete)
         End Using
     End Sub
 
