@@ -151,11 +151,7 @@ Public Class KinsenTests
             Dim undone As String = Nothing
             Dim figure As Image = Nothing
             RunTop(
-                Sub(top As FrmKinsenTop)
-                    top.lbxLineName.SelectedIndex = 0
-                    top.btnChange.PerformClick()
-                    top.btnClose.PerformClick()
-                End Sub,
+                Opens(0),
                 Sub(main As FrmKinsenMain)
                     Grid.Type(main.dgvTettou, "鉄塔番号", 1, "T7")
                     edited = main.dgvJyuudan("鉄塔～鉄塔", 2).Value.ToString()
@@ -184,11 +180,7 @@ Public Class KinsenTests
             Dim pdf As String = IO.Path.Combine(w.Path, "report.pdf")
             Dim preview As String = Nothing
             RunTop(
-                Sub(top As FrmKinsenTop)
-                    top.lbxLineName.SelectedIndex = 0
-                    top.btnChange.PerformClick()
-                    top.btnClose.PerformClick()
-                End Sub,
+                Opens(0),
                 Sub(main As FrmKinsenMain)
                     main.btnPrint.PerformClick()
                     main.btnClose.PerformClick()
@@ -209,6 +201,15 @@ Public Class KinsenTests
             Next
         End Using
     End Sub
+
+    ''' <summary>What a user does on FrmKinsenTop to open the line listed at the index, and then to close.</summary>
+    Private Shared Function Opens(ByVal index As Integer) As Action(Of FrmKinsenTop)
+        Return Sub(top)
+                   top.lbxLineName.SelectedIndex = index
+                   top.btnChange.PerformClick()
+                   top.btnClose.PerformClick()
+               End Sub
+    End Function
 
     ''' <summary>Opens a new line of the given tower count and runs the action on it.</summary>
     Private Shared Function NewLine(ByVal count As String, ByVal edit As Action(Of FrmKinsenMain), ByVal ParamArray replies() As Object) As Answers
@@ -342,11 +343,7 @@ Public Class KinsenTests
             Dim spans As Func(Of FrmKinsenMain, String()) =
                 Function(m) m.dgvTettou.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("No").Value.ToString() & ":" & m.dgvJyuudan("鉄塔～鉄塔", r.Index).Value.ToString()).ToArray()
             RunTop(
-                Sub(top As FrmKinsenTop)
-                    top.lbxLineName.SelectedIndex = 0
-                    top.btnChange.PerformClick()
-                    top.btnClose.PerformClick()
-                End Sub,
+                Opens(0),
                 Sub(main As FrmKinsenMain)
                     main.dgvTettou.CurrentCell = main.dgvTettou("鉄塔番号", 1)
                     main.btnRowInsert.PerformClick()
