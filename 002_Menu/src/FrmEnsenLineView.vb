@@ -49,6 +49,10 @@ Public Class FrmEnsenLineView
         bsEnsenSekouTettou = bsTettou
 
         bsEnsenSekouJyuudan = bsJyuudan
+        ' Mono drops the relation of a binding source bound to another one while the caller's form
+        ' is being initialised; both lists take the master's relation to its towers again.
+        bsEnsenSekouTettou.DataMember = CType(bsMaster.List, DataView).Table.ChildRelations(0).RelationName
+        bsEnsenSekouJyuudan.DataMember = bsEnsenSekouTettou.DataMember
         ' Any other LoadType leaves the edit group at its designer default, which is visible.
         If Me.FormLoadType = FrmEnsenLineView.LoadType.Import Then
             Me.gpbLineNameEdit.Visible = True

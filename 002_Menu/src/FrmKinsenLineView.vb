@@ -62,6 +62,10 @@ Public Class FrmKinsenLineView
         ' PositionChanged handlers onto them.
         Me.bsKinsenSekouTettou = bsTettou
         Me.bsKinsenSekouJyuudan = bsJyuudan
+        ' Mono drops the relation of a binding source bound to another one while the caller's form
+        ' is being initialised; both lists take the master's relation to its towers again.
+        Me.bsKinsenSekouTettou.DataMember = CType(bsMaster.List, DataView).Table.ChildRelations(0).RelationName
+        Me.bsKinsenSekouJyuudan.DataMember = Me.bsKinsenSekouTettou.DataMember
 
         'データセットを設定
         Me.bsGaishi.DataSource = Me.dsDataMainte

@@ -6,16 +6,6 @@ Public Class KinsenTests
 
     Private Const Kinsen As String = Databases.Dir & "KinsenSekou.mdb"
 
-    ''' <summary>A saved line with three towers and its two spans.</summary>
-    Private Shared Sub SeedLine(ByVal name As String, ByVal code As String)
-        Databases.Execute(Kinsen, "INSERT INTO Master (LineName, ControlCode) VALUES (?, ?)", name, code)
-        For i As Integer = 1 To 3
-            Databases.Execute(Kinsen, "INSERT INTO KinsenSekou (No, TettouNo, L1, L2, L3, L4, L5, L6, L7, e, B1, B2, B3, gaishi, curve, Shita1, Shita2, I1, I2, NoToNo, S, H, ControlCode) " &
-                              "VALUES (?, ?, ?, 0, 0, 0, ?, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, ?, ?, ?, ?)",
-                              i, "T" & i, 10 + i, 10 + i, If(i = 1, "", "T" & (i - 1) & "～T" & i), If(i = 1, "", (100 * i).ToString("0.0")), "0.0", code)
-        Next
-    End Sub
-
     Private Shared Function Towers(ByVal name As String) As DataTable
         Return Databases.Query(Kinsen, "SELECT k.* FROM KinsenSekou k JOIN Master m ON m.ControlCode = k.ControlCode WHERE m.LineName = '" & name & "' ORDER BY k.No")
     End Function
@@ -85,8 +75,8 @@ Public Class KinsenTests
     Public Sub LineReopensWithItsValuesAndIsChanged()
         Using w As New WorkDir
             Databases.Make()
-            SeedLine("線A", "C1")
-            SeedLine("線B", "C2")
+            Databases.SeedKinsenLine("線A", "C1")
+            Databases.SeedKinsenLine("線B", "C2")
             Dim shown() As String = Nothing
             Dim names() As String = Nothing
             RunTop(
@@ -123,8 +113,8 @@ Public Class KinsenTests
     Public Sub LineIsDeleted()
         Using w As New WorkDir
             Databases.Make()
-            SeedLine("線A", "C1")
-            SeedLine("線B", "C2")
+            Databases.SeedKinsenLine("線A", "C1")
+            Databases.SeedKinsenLine("線B", "C2")
             Dim names() As String = Nothing
             Dim a As Answers = RunTop(
                 Sub(top As FrmKinsenTop)
@@ -146,7 +136,7 @@ Public Class KinsenTests
     Public Sub UnsavedEditsAreUndoneAndTheFigureIsShown()
         Using w As New WorkDir
             Databases.Make()
-            SeedLine("線A", "C1")
+            Databases.SeedKinsenLine("線A", "C1")
             Dim edited As String = Nothing
             Dim undone As String = Nothing
             Dim figure As Image = Nothing
@@ -176,7 +166,7 @@ Public Class KinsenTests
     Public Sub ReportIsPreviewedAndSavedAsPdf()
         Using w As New WorkDir
             Databases.Make()
-            SeedLine("線A", "C1")
+            Databases.SeedKinsenLine("線A", "C1")
             Dim pdf As String = IO.Path.Combine(w.Path, "report.pdf")
             Dim preview As String = Nothing
             RunTop(
@@ -253,7 +243,7 @@ Public Class KinsenTests
     Public Sub SaveChecksTheLineBeforeWriting()
         Using w As New WorkDir
             Databases.Make()
-            SeedLine("線B", "C2")
+            Databases.SeedKinsenLine("線B", "C2")
             Dim a As Answers = NewLine("3",
                 Sub(main As FrmKinsenMain)
                     main.btnEntry.PerformClick()
@@ -337,7 +327,7 @@ Public Class KinsenTests
     Public Sub SpansFollowInsertedAndDeletedTowers()
         Using w As New WorkDir
             Databases.Make()
-            SeedLine("線A", "C1")
+            Databases.SeedKinsenLine("線A", "C1")
             Dim afterInsert() As String = Nothing
             Dim afterDelete() As String = Nothing
             Dim spans As Func(Of FrmKinsenMain, String()) =

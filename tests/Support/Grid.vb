@@ -17,4 +17,11 @@ Public Module Grid
         dgv.EndEdit()
     End Sub
 
+    ''' <summary>Clicks the cell, as the grid raises CellClick for a mouse click on it.</summary>
+    Public Sub Click(ByVal dgv As DataGridView, ByVal column As String, ByVal row As Integer)
+        dgv.CurrentCell = dgv(column, row)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(dgv, {New DataGridViewCellEventArgs(dgv.Columns(column).Index, row)})
+    End Sub
+
 End Module

@@ -12,6 +12,8 @@ Public NotInheritable Class WorkDir
     Public ReadOnly Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "plc-test-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
+        'Mono のファイルダイアログは前回のフォルダがなければデスクトップを開き、それもなければ警告を出す
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Directory.CreateDirectory(Path)
         Environment.CurrentDirectory = Path
     End Sub
