@@ -156,19 +156,19 @@ Public Class FrmBackup
                 Directory.CreateDirectory(backuppath)
             End If
             If ckbPowerLine.Checked Then
-                File.Copy(PLMdbPath, backuppath & "\" & PLMdbName, True)
+                File.Copy(PLMdbPath, backuppath & "/" & PLMdbName, True)
             End If
 
             If ckbWireRope.Checked Then
-                File.Copy(WireMdbPath, backuppath & "\" & WireMdbName, True)
+                File.Copy(WireMdbPath, backuppath & "/" & WireMdbName, True)
             End If
 
             If ckbEnsen.Checked Then
-                File.Copy(EnsenSekouMdbPath, backuppath & "\" & EnsenMdbName, True)
+                File.Copy(EnsenSekouMdbPath, backuppath & "/" & EnsenMdbName, True)
             End If
 
             If ckbKinsen.Checked Then
-                File.Copy(KinsenSekouMdbPath, backuppath & "\" & KinsenMdbName, True)
+                File.Copy(KinsenSekouMdbPath, backuppath & "/" & KinsenMdbName, True)
             End If
         Catch ex As Exception
 
@@ -185,12 +185,12 @@ Public Class FrmBackup
         Dim saveFileName As String = "データメンテバックアップ"
         Try
             ' すでにデータメンテバックアップフォルダがある場合
-            If Directory.Exists(saveDirectry & "\" & saveFileName) Then
+            If Directory.Exists(saveDirectry & "/" & saveFileName) Then
                 ' A folder from an earlier run is never reused: later runs add a yyyyMMdd_HHmmss
                 ' suffix, so each backup lands in its own folder.
-                saveDirectry &= "\" & saveFileName & "[" & Now.ToString("yyyyMMdd_HHmmss") & "]"
+                saveDirectry &= "/" & saveFileName & "[" & Now.ToString("yyyyMMdd_HHmmss") & "]"
             Else
-                saveDirectry &= "\" & saveFileName
+                saveDirectry &= "/" & saveFileName
             End If
             Directory.CreateDirectory(saveDirectry)
             ' Set before the copies so the caller can open the folder, but the caller uses it only
@@ -200,19 +200,19 @@ Public Class FrmBackup
             If ckbPowerLine.Checked Then
                 ' File.Copy has no overwrite flag here, so copying onto an existing file throws
                 ' and ends in the failure message below.
-                File.Copy(PLMdbPath, saveDirectry & "\電力線.ppmb")
+                File.Copy(PLMdbPath, saveDirectry & "/電力線.ppmb")
             End If
 
             If ckbWireRope.Checked Then
-                File.Copy(WireMdbPath, saveDirectry & "\ワイヤロープ.pwmb")
+                File.Copy(WireMdbPath, saveDirectry & "/ワイヤロープ.pwmb")
             End If
 
             If ckbEnsen.Checked Then
-                File.Copy(EnsenSekouMdbPath, saveDirectry & "\延線施工.pemb")
+                File.Copy(EnsenSekouMdbPath, saveDirectry & "/延線施工.pemb")
             End If
 
             If ckbKinsen.Checked Then
-                File.Copy(KinsenSekouMdbPath, saveDirectry & "\緊線施工.pkmb")
+                File.Copy(KinsenSekouMdbPath, saveDirectry & "/緊線施工.pkmb")
             End If
 
         Catch ex As Exception

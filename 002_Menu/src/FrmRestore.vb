@@ -233,7 +233,7 @@ Public Class FrmRestore
     Private Function FileTakeShelter() As Boolean
 
         'データディレクトリのバックアップディレクトリパス
-        Dim bkDir As String = PLCDataDirPath & "\backup"
+        Dim bkDir As String = PLCDataDirPath & "/backup"
 
         Try
 
@@ -250,28 +250,28 @@ Public Class FrmRestore
                 If IO.File.Exists(WireMdbPath) Then
                     ' Overwrite is on, so each restore replaces the copy left by the previous one;
                     ' the backup folder holds only one earlier version per kind.
-                    IO.File.Copy(WireMdbPath, bkDir & "\" & WireMdbName, True)
+                    IO.File.Copy(WireMdbPath, bkDir & "/" & WireMdbName, True)
                 End If
             End If
 
             If Not String.IsNullOrEmpty(txtPowerLineReference.Text) Then
                 '電力線のデータファイルをバックアップへコピーする
                 If IO.File.Exists(PLMdbPath) Then
-                    IO.File.Copy(PLMdbPath, bkDir & "\" & PLMdbName, True)
+                    IO.File.Copy(PLMdbPath, bkDir & "/" & PLMdbName, True)
                 End If
             End If
 
             If Not String.IsNullOrEmpty(txtEnsenReference.Text) Then
                 '延線施工のデータファイルをバックアップへコピーする
                 If IO.File.Exists(EnsenSekouMdbPath) Then
-                    IO.File.Copy(EnsenSekouMdbPath, bkDir & "\" & EnsenMdbName, True)
+                    IO.File.Copy(EnsenSekouMdbPath, bkDir & "/" & EnsenMdbName, True)
                 End If
             End If
 
             If Not String.IsNullOrEmpty(txtKinsenReference.Text) Then
                 '緊線施工のデータファイルをバックアップへコピーする
                 If IO.File.Exists(KinsenSekouMdbPath) Then
-                    IO.File.Copy(KinsenSekouMdbPath, bkDir & "\" & KinsenMdbName, True)
+                    IO.File.Copy(KinsenSekouMdbPath, bkDir & "/" & KinsenMdbName, True)
                 End If
             End If
 
