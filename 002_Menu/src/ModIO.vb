@@ -1,6 +1,7 @@
 Imports System.Data.OleDb
+Imports Gslsn08.Win.Forms
 
-''' <summary>Reading the databases.</summary>
+''' <summary>Reading and writing the databases.</summary>
 Module ModIO
 
     ''' <summary>Fills the table with what the SQL selects from the database of the connection string.</summary>
@@ -10,5 +11,34 @@ Module ModIO
             da.Fill(dt)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Writes the added, changed and deleted rows of each table through the adapter at the same
+    ''' index, in one transaction on the first adapter's connection. A failure rolls back, is shown,
+    ''' and gives False.
+    ''' </summary>
+    Friend Function UpdateInTransaction(ByVal adapters() As dsDataMainteTableAdapters.TableAdapterBase, ByVal tables() As DataTable) As Boolean
+        Dim tran As OleDbTransaction = Nothing
+        Try
+            Dim cn As OleDbConnection = adapters(0).OpenConnection()
+            tran = adapters(0).BeginTransaction(cn)
+            For i As Integer = 1 To adapters.Length - 1
+                adapters(i).Connection = cn
+                adapters(i).Transaction(tran)
+            Next
+            For i As Integer = 0 To adapters.Length - 1
+                adapters(i).Update(tables(i).Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
+            Next
+            tran.Commit()
+            Return True
+        Catch ex As Exception
+            If tran IsNot Nothing Then tran.Rollback()
+            MessageBoxCust.Show("保存処理に失敗しました。ロールバックが実行されます。" & Environment.NewLine & Environment.NewLine & ex.Message, _
+                                "保存失敗", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        Finally
+            adapters(0).CloseConnection()
+        End Try
+    End Function
 
 End Module

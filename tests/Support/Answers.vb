@@ -44,10 +44,15 @@ Public NotInheritable Class Answers
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If _failure Is Nothing AndAlso _clock.Elapsed.TotalSeconds > 60 Then _failure = New TimeoutException("画面が閉じません: " & String.Join(", ", Messages))
         If _failure IsNot Nothing Then
-            'キャンセルで閉じる(閉じる前の確認もキャンセルで答える)
+            'キャンセルで閉じる(閉じる前の確認も次のタイマーがキャンセルで答える)
             For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-                f.DialogResult = DialogResult.Cancel
-                f.Close()
+                StartTimer()
+                Try
+                    f.DialogResult = DialogResult.Cancel
+                    f.Close()
+                Finally
+                    StopTimer()
+                End Try
             Next
             Return
         End If
