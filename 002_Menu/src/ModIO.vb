@@ -12,6 +12,14 @@ Module ModIO
         End Using
     End Sub
 
+    ''' <summary>True when the database file is in the folder; otherwise it is reported and the caller stops.</summary>
+    Public Function FileIsNotFound(ByVal dirPath As String, ByVal fileName As String) As Boolean
+        Dim path As String = If(dirPath.EndsWith("/"), dirPath & fileName, dirPath & "/" & fileName)
+        If IO.File.Exists(path) Then Return True
+        MessageBoxCust.Show(path & "が見つかりません。", fileName & " ReadError", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Return False
+    End Function
+
     ''' <summary>
     ''' Writes the added, changed and deleted rows of each table through the adapter at the same
     ''' index, in one transaction on the first adapter's connection. A failure rolls back, is shown,
