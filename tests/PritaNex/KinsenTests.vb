@@ -246,6 +246,9 @@ Public Class KinsenTests
             Databases.SeedKinsenLine("線B", "C2")
             Dim a As Answers = NewLine("3",
                 Sub(main As FrmKinsenMain)
+                    main.txtLineName.Text = New String("線"c, 31)
+                    main.ValidateChildren()
+                    main.txtLineName.Text = ""
                     main.btnEntry.PerformClick()
                     main.txtLineName.Text = "線B"
                     main.btnEntry.PerformClick()
@@ -261,8 +264,8 @@ Public Class KinsenTests
                     main.btnClose.PerformClick()
                     main.btnClose.PerformClick()
                 End Sub,
-                DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
-            Assert.Equal({"線路名が未入力です。線路名を入力してください。",
+                DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
+            Assert.Equal({"半角60文字以内で入力してください。", "線路名が未入力です。線路名を入力してください。",
                           "入力されている線路名は既に保存されています。" & Environment.NewLine & "異なる線路名を入力してください。",
                           "【1行目】の鉄塔番号が未入力です。",
                           "【2行目】のカーブ方向が未選択です。",
@@ -278,6 +281,7 @@ Public Class KinsenTests
         Using w As New WorkDir
             Databases.Make()
             Dim cells() As Object = Nothing
+            Dim modes() As Boolean = Nothing
             Dim a As Answers = NewLine("2",
                 Sub(main As FrmKinsenMain)
                     Grid.Type(main.dgvTettou, "鉄塔番号", 0, "1")
@@ -291,12 +295,15 @@ Public Class KinsenTests
                     Grid.Type(main.dgvJyuudan, "H(ｍ)", 1, "-500")
                     cells = {main.dgvTettou("L1(ｍ)", 0).Value, main.dgvTettou("e(ｍ)", 0).Value, main.dgvTettou("I1(kg)", 1).Value,
                              main.dgvTettou("I1(kg)", 1).ReadOnly, main.dgvJyuudan("S(ｍ)", 1).Value, main.dgvJyuudan("H(ｍ)", 1).Value}
+                    main.btnTettouTwSet.PerformClick()
+                    modes = {main.spcEnsen.Panel1.Enabled, main.spcEnsen.Panel2.Enabled}
                     main.btnClose.PerformClick()
                 End Sub,
                 DialogResult.OK, DialogResult.OK, DialogResult.Yes)
             Assert.Equal({"入力値が範囲外です。範囲:0.0～40.0", "入力値が範囲外です。範囲:10.0～2000.0",
                           "現在の内容は編集後、保存されていません。" & Environment.NewLine & "このまま終了してもよろしいですか？"}, a.Messages)
             Assert.Equal({CObj(0D), -9D, 0D, True, "", "-500.0"}, cells)
+            Assert.Equal({True, False}, modes)
         End Using
     End Sub
 
