@@ -460,22 +460,51 @@ Partial Public Class DataGridView_Cust
 End Class
 
 ''' <summary>
-''' A combo box cell that Mono can commit. Mono parses the text the cell shows as the value itself,
-''' which fails where the column shows one member of its DataSource and stores another; here the
-''' text becomes the value of the item that shows it.
+''' A combo box cell that shows and commits under Mono as on .NET, where the column shows one member
+''' of its DataSource and stores another: the cell shows the text of the item that holds its value,
+''' its list opens on that item, and the chosen text becomes the value of the item that shows it.
 ''' </summary>
 Public Class ComboBoxCell_Cust
     Inherits DataGridViewComboBoxCell
 
     Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, _
                                                   ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
-        Dim dt As DataTable = TryCast(Me.DataSource, DataTable)
-        If dt IsNot Nothing Then
-            For Each r As DataRow In dt.Rows
-                If r(Me.DisplayMember).ToString = Convert.ToString(formattedValue) Then Return r(Me.ValueMember)
-            Next
-        End If
+        Dim r As DataRow = ItemOf(Me.DisplayMember, formattedValue)
+        If r IsNot Nothing Then Return r(Me.ValueMember)
         Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+    'Mono shows the value itself: the cell shows the text of the item that holds the value
+    Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, _
+                                                   ByVal valueTypeConverter As TypeConverter, ByVal formattedValueTypeConverter As TypeConverter, _
+                                                   ByVal context As DataGridViewDataErrorContexts) As Object
+        Dim r As DataRow = ItemOf(Me.ValueMember, value)
+        If r IsNot Nothing Then Return r(Me.DisplayMember)
+        Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+    End Function
+
+    'Mono opens the editor on the first item: it opens on the item the cell shows
+    Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        Dim cmb As ComboBox = CType(Me.DataGridView.EditingControl, ComboBox)
+        Dim i As Integer = cmb.FindStringExact(Convert.ToString(initialFormattedValue))
+        If i >= 0 Then cmb.SelectedIndex = i
+    End Sub
+
+    'Mono commits the cell on leaving it even when nothing was chosen: the same value is not written again
+    Protected Overrides Function SetValue(ByVal rowIndex As Integer, ByVal value As Object) As Boolean
+        If Convert.ToString(value) = Convert.ToString(Me.GetValue(rowIndex)) Then Return False
+        Return MyBase.SetValue(rowIndex, value)
+    End Function
+
+    'The item of the DataSource whose member holds the value, or Nothing
+    Private Function ItemOf(ByVal member As String, ByVal value As Object) As DataRow
+        Dim dt As DataTable = TryCast(Me.DataSource, DataTable)
+        If dt Is Nothing OrElse value Is Nothing Then Return Nothing
+        For Each r As DataRow In dt.Rows
+            If r(member).ToString = value.ToString Then Return r
+        Next
+        Return Nothing
     End Function
 
 End Class

@@ -33,11 +33,23 @@ Namespace DMEnsenSekou
             End If
         End Sub
 
+        '列の型に合わない値は使わず、そのセルの編集を続けさせる
+        Private Sub dgv_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvLine.DataError, dgvTettou.DataError
+            MessageBoxCust.Show("入力形式が間違っています。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            e.Cancel = True
+        End Sub
+
         Private Sub btnLineAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLineAdd.Click
             Dim dr As dsDataMainte.EnsenSekouMasterRow = Me.dsDataMainte.EnsenSekouMaster.NewEnsenSekouMasterRow
             dr.LineName = ""
-            'コントロールコードは緊線施工(FrmKinsenTop)と同じ作り方
-            dr.ControlCode = Date.Now.ToString + "+" + My.Computer.Info.AvailablePhysicalMemory.ToString
+            'コントロールコードは緊線施工(FrmKinsenTop)と同じ作り方。表にあるコードと重なれば数を一つずつ増やす
+            Dim time As String = Date.Now.ToString
+            Dim mem As ULong = My.Computer.Info.AvailablePhysicalMemory
+            dr.ControlCode = time + "+" + mem.ToString
+            While Me.dsDataMainte.EnsenSekouMaster.Rows.Cast(Of DataRow).Any(Function(r) dr.ControlCode.Equals(r("ControlCode", If(r.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current))))
+                mem += 1UL
+                dr.ControlCode = time + "+" + mem.ToString
+            End While
             Me.dsDataMainte.EnsenSekouMaster.Rows.Add(dr)
             Me.bsEnsenSekouMaster.Position = Me.bsEnsenSekouMaster.Count - 1
             Me.ShowTowers()
@@ -58,7 +70,8 @@ Namespace DMEnsenSekou
             Dim drv As DataRowView = CType(Me.bsEnsenSekouMaster.Current, DataRowView)
             If drv Is Nothing Then Exit Sub
             Dim dr As dsDataMainte.EnsenSekouRow = Me.dsDataMainte.EnsenSekou.NewEnsenSekouRow
-            dr.No = CShort(drv.Row.GetChildRows(RELATION).Length + 1)
+            '線路の鉄塔の最大のNoの次
+            dr.No = CShort(drv.Row.GetChildRows(RELATION).Select(Function(t) If(t.IsNull("No"), 0, CInt(t("No")))).DefaultIfEmpty(0).Max() + 1)
             dr.ControlCode = CType(drv.Row, dsDataMainte.EnsenSekouMasterRow).ControlCode
             Me.dsDataMainte.EnsenSekou.Rows.Add(dr)
         End Sub
@@ -68,6 +81,7 @@ Namespace DMEnsenSekou
         End Sub
 
         Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+            If Not (Me.dgvLine.EndEdit() AndAlso Me.dgvTettou.EndEdit()) Then Exit Sub
             Me.bsEnsenSekouMaster.EndEdit()
             Me.bsEnsenSekou.EndEdit()
             If UpdateInTransaction({Me.taEnsenSekouMaster, Me.taEnsenSekou}, {Me.dsDataMainte.EnsenSekouMaster, Me.dsDataMainte.EnsenSekou}) Then

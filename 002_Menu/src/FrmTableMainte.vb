@@ -24,8 +24,15 @@ Public Class FrmTableMainte
         Me.dgvTable.Columns("CheckExport").Visible = False
     End Sub
 
+    '列の型に合わない値は使わず、そのセルの編集を続けさせる
+    Private Sub dgvTable_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTable.DataError
+        MessageBoxCust.Show("入力形式が間違っています。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        e.Cancel = True
+    End Sub
+
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Me.bsTable.AddNew()
+        _table.Rows.Add(_table.NewRow())
+        Me.bsTable.Position = Me.bsTable.Count - 1
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -33,6 +40,7 @@ Public Class FrmTableMainte
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If Not Me.dgvTable.EndEdit() Then Exit Sub
         Me.bsTable.EndEdit()
         If UpdateInTransaction({_adapter}, {_table}) Then
             ' Reloaded so that added records show the keys the database gave them.

@@ -88,7 +88,8 @@ Public Class KinsenTests
                 End Sub,
                 Sub(main As FrmKinsenMain)
                     shown = {main.txtLineName.Text, main.dgvTettou("鉄塔番号", 2).Value.ToString(), main.dgvTettou("L1(ｍ)", 2).Value.ToString(),
-                             main.dgvJyuudan("鉄塔～鉄塔", 2).Value.ToString(), main.dgvJyuudan("S(ｍ)", 2).Value.ToString()}
+                             main.dgvJyuudan("鉄塔～鉄塔", 2).Value.ToString(), main.dgvJyuudan("S(ｍ)", 2).Value.ToString(),
+                             main.dgvTettou("＊", 2).FormattedValue.ToString(), main.dgvTettou("＃", 2).FormattedValue.ToString()}
                     main.txtLineName.Text = "線C"
                     Grid.Type(main.dgvTettou, "鉄塔番号", 2, "T9")
                     Grid.Type(main.dgvTettou, "L1(ｍ)", 0, "20")
@@ -98,7 +99,7 @@ Public Class KinsenTests
                     main.btnClose.PerformClick()
                 End Sub,
                 DialogResult.Yes, DialogResult.OK)
-            Assert.Equal({"線B", "T3", "13", "T2～T3", "300.0"}, shown)
+            Assert.Equal({"線B", "T3", "13", "T2～T3", "300.0", "耐張", "―"}, shown)
             Assert.Equal({"線A", "線C"}, names)
             Dim rows As DataTable = Towers("線C")
             Assert.Equal({"T1", "T2", "T9"}, Column(rows, "TettouNo"))
