@@ -23,6 +23,14 @@ Partial Public Class DataGridView_Cust
     Public Sub New()
         Me.InitializeComponent()
     End Sub
+    'Mono draws no tick for a value that is no Boolean: check box columns take CheckBoxCell_Cust
+    Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
+        If TypeOf e.Column Is DataGridViewCheckBoxColumn AndAlso Not TypeOf e.Column.CellTemplate Is CheckBoxCell_Cust Then
+            e.Column.CellTemplate = New CheckBoxCell_Cust
+        End If
+        MyBase.OnColumnAdded(e)
+    End Sub
+
 #Region "行番号"
     <Description("行番号を振るかどうかを指定します。"), _
      DefaultValue(False), Category("表示2")> _
@@ -506,5 +514,31 @@ Public Class ComboBoxCell_Cust
         Next
         Return Nothing
     End Function
+
+End Class
+
+''' <summary>
+''' A check box cell that shows its tick under Mono as on .NET: Mono draws a tick only for a Boolean
+''' or CheckState value; here a value equal to the column's TrueValue is drawn ticked, any other
+''' value as an empty box.
+''' </summary>
+Public Class CheckBoxCell_Cust
+    Inherits DataGridViewCheckBoxCell
+
+    Protected Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, _
+                                  ByVal elementState As DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, _
+                                  ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, _
+                                  ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
+        Dim trueValue As Object = CType(Me.OwningColumn, DataGridViewCheckBoxColumn).TrueValue
+        If trueValue Is Nothing OrElse (paintParts And DataGridViewPaintParts.ContentForeground) = 0 Then
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+            Return
+        End If
+        MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, _
+                     paintParts And Not DataGridViewPaintParts.ContentForeground)
+        Dim ticked As Boolean = value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso value.Equals(Convert.ChangeType(trueValue, value.GetType()))
+        CheckBoxRenderer.DrawCheckBox(graphics, New Point(cellBounds.X + (cellBounds.Width - 13) \ 2, cellBounds.Y + (cellBounds.Height - 13) \ 2), _
+                                      If(ticked, VisualStyles.CheckBoxState.CheckedNormal, VisualStyles.CheckBoxState.UncheckedNormal))
+    End Sub
 
 End Class

@@ -170,6 +170,33 @@ Public Class ExportImportTests
         End Using
     End Sub
 
+    ''' <summary>The dark pixels in the middle of a row's check box, as the grid draws it.</summary>
+    Private Shared Function TickPixels(ByVal dgv As DataGridView, ByVal row As Integer) As Integer
+        Using bmp As New Bitmap(dgv.Width, dgv.Height)
+            dgv.DrawToBitmap(bmp, New Rectangle(Point.Empty, dgv.Size))
+            Dim cell As Rectangle = dgv.GetCellDisplayRectangle(dgv.Columns("clmCheck").Index, row, False)
+            Dim c As New Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2)
+            Return Enumerable.Range(-3, 7).Sum(Function(x) Enumerable.Range(-3, 7).Count(Function(y) bmp.GetPixel(c.X + x, c.Y + y).GetBrightness() < 0.5))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub TickedRowsShowATick()
+        Using w As New WorkDir
+            Databases.Make()
+            Databases.Execute(PowerLine, "INSERT INTO PowerLineData (種別) VALUES ('A'), ('B')")
+            Dim pixels() As Integer = Nothing
+            Import(New FrmExportPowerLine,
+                Sub(f As FrmExportPowerLine)
+                    Grid.Click(f.dgvPowerLine, "clmCheck", 1)
+                    pixels = {TickPixels(f.dgvPowerLine, 0), TickPixels(f.dgvPowerLine, 1)}
+                    f.btnClose.PerformClick()
+                End Sub)
+            Assert.Equal(0, pixels(0))
+            Assert.NotEqual(0, pixels(1))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RegisteredRowsAreMarkedAndNewOnesGetTheNextKeys()
         Using w As New WorkDir
