@@ -94,6 +94,9 @@ Public Class FrmKinsenMain
 
     Private Sub FrmKinsenMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.icon
+        ' Mono scales the fixed Panel1 by the form's font but keeps the designed SplitterDistance,
+        ' which a later layout restores: the splitter takes the scaled width.
+        Me.spcEnsen.SplitterDistance = Me.spcEnsen.Panel1.Width
 
         If Me._NewData = True Then
             ' Suppresses CellValidating and span CellValueChanged while the rows are built.
@@ -631,10 +634,12 @@ Public Class FrmKinsenMain
 
     '碍子の設定
     Private Sub DgvCmbAddGaishi()
-        ' Returns if the combo already exists, because this runs again on every reload.
+        ' This runs again on every reload: a combo that already exists is taken out and added again
+        ' in its place, because Mono moves it ahead of the rebound columns.
         For Each dgvc As DataGridViewColumn In dgvTettou.Columns
             If dgvc.Name = "＊" AndAlso TypeOf dgvc Is DataGridViewComboBoxColumn Then
-                Exit Sub
+                dgvTettou.Columns.Remove(dgvc)
+                Exit For
             End If
         Next
 
@@ -668,7 +673,8 @@ Public Class FrmKinsenMain
     Private Sub DgvCmbAddCurve()
         For Each dgvc As DataGridViewColumn In dgvTettou.Columns
             If dgvc.Name = "＃" AndAlso TypeOf dgvc Is DataGridViewComboBoxColumn Then
-                Exit Sub
+                dgvTettou.Columns.Remove(dgvc)
+                Exit For
             End If
         Next
 
@@ -691,9 +697,8 @@ Public Class FrmKinsenMain
         dgvCmbC.ValueMember = "Index"
         dgvCmbC.Width = 42
 
-        ' I1.Index − 1 is the hidden ＃ text column, so the combo lands just before it, right after
-        ' θ(’).
-        dgvTettou.Columns.Insert(dgvTettou.Columns("I1(kg)").Index - 1, _
+        ' Right after θ(’), ahead of the hidden ＃ text column (which a reload under Mono leaves out).
+        dgvTettou.Columns.Insert(dgvTettou.Columns("θ(’)").Index + 1, _
                 dgvCmbC)
     End Sub
 

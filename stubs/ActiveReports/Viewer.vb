@@ -28,6 +28,7 @@ Namespace Viewer
         Inherits UserControl
 
         Private Const Dpi As Single = 72
+        Private Const PageToolId As Integer = 19   'the default toolbar's ページ数
         Private ReadOnly _strip As New ToolStrip
         Private ReadOnly _pages As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = SystemColors.AppWorkspace}
         Private _document As Doc.Document
@@ -39,6 +40,7 @@ Namespace Viewer
             Controls.Add(_pages)
             Controls.Add(_strip)
             AddHandler _pages.Paint, AddressOf PaintPages
+            ShowPageCount(0)
             ShowTools()
         End Sub
 
@@ -56,8 +58,15 @@ Namespace Viewer
                 Dim count As Integer = If(value Is Nothing, 0, value.Pages.Count)
                 _pages.AutoScrollMinSize = New Size(CInt(Doc.Page.PageWidth * Dpi) + 20, CInt((Doc.Page.PageHeight * Dpi + 10) * count) + 10)
                 _pages.Invalidate()
+                ShowPageCount(count)
             End Set
         End Property
+
+        'The toolbar's page tool shows the document's page count
+        Private Sub ShowPageCount(ByVal count As Integer)
+            Dim tool As Toolbar.Tool = Toolbar.Tools.FirstOrDefault(Function(t) t.Id = PageToolId)
+            If tool IsNot Nothing Then tool.Caption = If(count = 0, "", count & " ページ")
+        End Sub
 
         Private Sub ShowTools()
             If Toolbar Is Nothing Then Return
@@ -82,7 +91,8 @@ Namespace Viewer
             For Each p As Doc.Page In _document.Pages
                 g.FillRectangle(Brushes.White, 0, 0, Doc.Page.PageWidth * Dpi, Doc.Page.PageHeight * Dpi)
                 For Each item As Doc.PageItem In p.Items
-                    Using f As New Font(Font.FontFamily, item.FontSize, GraphicsUnit.Point)
+                    'A point is one unit of the 72-per-inch layout, as the positions are
+                    Using f As New Font(Font.FontFamily, item.FontSize, GraphicsUnit.Pixel)
                         g.DrawString(item.Text, f, Brushes.Black, item.X * Dpi, item.Y * Dpi)
                     End Using
                 Next
@@ -186,7 +196,7 @@ Namespace Toolbar
             _changed = changed
             Tools = New ToolsCollection(changed)
             For Each caption As String In {"目次", "", "印刷...", "", "コピー", "", "検索", "", "単一ページ", "複数ページ", "連続ページ", "", _
-                                           "縮小", "拡大", "100%", "", "前ページ", "次ページ", "1/1", "", "戻る", "進む", "注釈", "再表示"}
+                                           "縮小", "拡大", "100%", "", "前ページ", "次ページ", "ページ数", "", "戻る", "進む", "注釈", "再表示"}
                 Dim t As Tool = If(caption = "", CType(New Separator, Tool), New Button With {.Caption = caption, .ToolTip = caption})
                 t.Id = Tools.Count + 1
                 Tools.Add(t)

@@ -18,6 +18,11 @@ Public Class KinsenTests
         Return top.lbxLineName.Items.Cast(Of Object).Select(Function(i) top.lbxLineName.GetItemText(i)).ToArray()
     End Function
 
+    'The grid's visible columns in the order they are shown
+    Private Shared Function Order(ByVal dgv As DataGridView) As String()
+        Return dgv.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToArray()
+    End Function
+
     ''' <summary>Shows FrmKinsenTop while the replies answer what it opens.</summary>
     Private Shared Function RunTop(ByVal ParamArray replies() As Object) As Answers
         Dim a As New Answers(replies)
@@ -79,6 +84,8 @@ Public Class KinsenTests
             Databases.SeedKinsenLine("線B", "C2")
             Dim shown() As String = Nothing
             Dim names() As String = Nothing
+            Dim opened() As String = Nothing
+            Dim saved() As String = Nothing
             RunTop(
                 Sub(top As FrmKinsenTop)
                     top.lbxLineName.SelectedIndex = 1
@@ -95,18 +102,38 @@ Public Class KinsenTests
                     Grid.Type(main.dgvTettou, "L1(ｍ)", 0, "20")
                     main.btnDecide.PerformClick()
                     Grid.Type(main.dgvJyuudan, "S(ｍ)", 1, "250")
+                    opened = Order(main.dgvTettou)
                     main.btnEntry.PerformClick()
+                    saved = Order(main.dgvTettou)
                     main.btnClose.PerformClick()
                 End Sub,
                 DialogResult.Yes, DialogResult.OK)
             Assert.Equal({"線B", "T3", "13", "T2～T3", "300.0", "耐張", "―"}, shown)
             Assert.Equal({"線A", "線C"}, names)
+            Assert.Equal(opened, saved)
             Dim rows As DataTable = Towers("線C")
             Assert.Equal({"T1", "T2", "T9"}, Column(rows, "TettouNo"))
             Assert.Equal({"20", "12", "13"}, Column(rows, "L1"))
             Assert.Equal({"", "T1～T2", "T2～T9"}, Column(rows, "NoToNo"))
             Assert.Equal({"", "250.0", "300.0"}, Column(rows, "S"))
             Assert.Equal({"T1", "T2", "T3"}, Column(Towers("線A"), "TettouNo"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GridsStandUnderTheirLabelRows()
+        Using w As New WorkDir
+            Databases.Make()
+            Databases.SeedKinsenLine("線A", "C1")
+            Dim lefts() As Integer = Nothing
+            RunTop(
+                Opens(0),
+                Sub(main As FrmKinsenMain)
+                    lefts = {main.dgvTettou.Left, main.tlpClmName.Left, main.dgvJyuudan.Left, main.TableLayoutPanel2.Left}
+                    main.btnClose.PerformClick()
+                End Sub)
+            Assert.Equal(lefts(1), lefts(0))
+            Assert.Equal(lefts(3), lefts(2))
         End Using
     End Sub
 
