@@ -23,6 +23,7 @@ Partial Public Class DataGridView_Cust
     Public Sub New()
         Me.InitializeComponent()
     End Sub
+
     'Mono draws no tick for a value that is no Boolean: check box columns take CheckBoxCell_Cust
     Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
         If TypeOf e.Column Is DataGridViewCheckBoxColumn AndAlso Not TypeOf e.Column.CellTemplate Is CheckBoxCell_Cust Then
