@@ -38,6 +38,7 @@ Public Class DlgInput
         Dim g As Graphics = Graphics.FromImage(bmp)
         'Iconをビットマップに上書き描画
         g.DrawIcon(_Icon, 0, 0)
+        g.Dispose()
         'PictureBox1に関連付けを行う
         picIcon.Image = bmp
     End Sub
