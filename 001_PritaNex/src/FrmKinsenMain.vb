@@ -107,6 +107,7 @@ Public Class FrmKinsenMain
             If Me.SelectDataRead() = False Then
                 ' A failed read exits the whole application, not only this form.
                 Application.Exit()
+                Exit Sub
             End If
         End If
 
@@ -992,7 +993,7 @@ Public Class FrmKinsenMain
         ' Example: inserting at grid index 3 puts the new row at 3 and renumbers rows from index 3
         ' as 4, 5, and so on.
         Me.GyouNo(CRIndex, Me.dgvTettou, False)
-        Me.TettouDecide2(irIndex)
+        Me.TettouDecide2(CRIndex)
         Me.DgvFirstRowVisibleChange(Me.dgvJyuudan)
 
         dgvTettou.CurrentCell = dgvTettou.Item(dgvTettou.Columns("鉄塔番号").Index, _
@@ -1659,6 +1660,10 @@ Public Class FrmKinsenMain
             cmd.Transaction = tran
 
             If Me.DataUpdate2(cmd, dlgMsg) = False Then
+                myCon.Close()
+                myCon.Dispose()
+                cmd.Dispose()
+                tran.Dispose()
                 Return False
             End If
 
@@ -1739,10 +1744,13 @@ Public Class FrmKinsenMain
     End Function
 
     Private Sub DataReload()
-        Me._dtKinsen.Clear()
-        Me._dtKinsenEdit.Clear()
+        Dim dtOld As DataTable = Me._dtKinsen
+        Dim dtOldEdit As DataTable = Me._dtKinsenEdit
 
-        Me.SelectDataRead()
+        If Me.SelectDataRead() = False Then Exit Sub
+
+        dtOld.Clear()
+        dtOldEdit.Clear()
 
         Me.dgvTettou.Columns("Key").Visible = False
         Me.dgvJyuudan.Columns("Key").Visible = False
