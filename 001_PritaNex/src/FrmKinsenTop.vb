@@ -13,7 +13,8 @@ Public Class FrmKinsenTop
   Private _ControlCode As String											'コントロールコード
   Private _LineName As String
   ''' <summary>
-  ''' Set to No at load. It later takes the result of the last child dialog, or Yes after a delete.
+  ''' Set to No at load. It later takes the result of the last child dialog, or Yes after a delete,
+  ''' and keeps Yes once it has been set.
   ''' FormClosing hands this value to the caller.
   ''' </summary>
   Private _reNew As DialogResult            '何度も新規登録ができるフラグ
@@ -131,8 +132,9 @@ Public Class FrmKinsenTop
       _NewData = True
 
       Me.Visible = False                                      'このフォームを非表示にする
-      ' Kept so that closing this form passes on the child's result.
-      _reNew = frm.ShowDialog(Me)                             'モーダル表示
+      ' Kept so that closing this form passes on the child's result, unless Yes was already set.
+      Dim result As DialogResult = frm.ShowDialog(Me)         'モーダル表示
+      If (_reNew <> DialogResult.Yes) Then _reNew = result
     Catch ex As Exception
       MessageBoxCust.Show(ex.Message)
     Finally
@@ -159,7 +161,8 @@ Public Class FrmKinsenTop
       Me.Visible = False
       ' This method has no Catch, unlike NewEntry. An exception still restores this form, and then
       ' it propagates.
-      _reNew = frm.ShowDialog(Me)                      'モーダル表示
+      Dim result As DialogResult = frm.ShowDialog(Me)  'モーダル表示
+      If (_reNew <> DialogResult.Yes) Then _reNew = result
     Finally
       Me.Visible = True
       frm.Dispose()
