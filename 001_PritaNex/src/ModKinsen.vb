@@ -170,6 +170,7 @@ Module ModKinsen
                 "バックアップから復元しますか？", String.Concat(FileName, " ReadError"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
             If dr = Windows.Forms.DialogResult.No Then
                 Application.Exit()
+                Return False
             ElseIf dr = Windows.Forms.DialogResult.Yes Then
 
                 ' This path is relative to the current working directory, not the executable
@@ -182,7 +183,7 @@ Module ModKinsen
                     Return False
                 Else 'バックアップファイルが存在するとき
                     ' CreateDirectory does nothing if the folder already exists.
-                    System.IO.Directory.CreateDirectory(MdbDirPath) 'ディレクトリが存在しない場合は作る
+                    System.IO.Directory.CreateDirectory(DirPath) 'ディレクトリが存在しない場合は作る
                     ' Copy would throw if the target existed, but that was ruled out above. Copy
                     ' errors are not caught here.
                     System.IO.File.Copy(BackupPath, CopyPath)
