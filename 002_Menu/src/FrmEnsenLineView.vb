@@ -70,9 +70,11 @@ Public Class FrmEnsenLineView
         ' rebound to the sources passed to the constructor.
         Me.dgvTettou.DataSource = bsEnsenSekouTettou
         Me.dgvJyuudan.DataSource = bsEnsenSekouJyuudan
-        ' This throws when the tower grid has no rows; the ListChanged handler checks RowCount
-        ' first.
-        Me.dgvTettou.Rows(dgvTettou.RowCount - 1).Visible = False
+        ' Only done when the tower grid has more than one row, because the row holding the current
+        ' position cannot be hidden; the ListChanged handler checks RowCount too.
+        If dgvTettou.RowCount > 1 Then
+            Me.dgvTettou.Rows(dgvTettou.RowCount - 1).Visible = False
+        End If
         '編集状態に応じた初期表示を行う。
         Select Case Me.FormLoadType
             Case LoadType.Export
@@ -101,10 +103,12 @@ Public Class FrmEnsenLineView
             End Select
             ' Move the current cell to the first row before hiding the last one, because
             ' DataGridView refuses to hide the row that holds the current cell.
-            dgvTettou.CurrentCell = dgvTettou.Rows(0).Cells(Me.clmTettouNo.Name)
-            ' A list change rebuilds the grid rows, so the last tower row has to be hidden again
-            ' each time.
-            Me.dgvTettou.Rows(dgvTettou.RowCount - 1).Visible = False
+            If dgvTettou.RowCount > 1 Then
+                dgvTettou.CurrentCell = dgvTettou.Rows(0).Cells(Me.clmTettouNo.Name)
+                ' A list change rebuilds the grid rows, so the last tower row has to be hidden again
+                ' each time.
+                Me.dgvTettou.Rows(dgvTettou.RowCount - 1).Visible = False
+            End If
         End If
 
 
@@ -112,7 +116,9 @@ Public Class FrmEnsenLineView
     Private Sub bsEnsenSekouTettou_PositionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsEnsenSekouJyuudan.PositionChanged, bsEnsenSekouTettou.PositionChanged
         Dim Sender2 As BindingSource = DirectCast(sender, BindingSource)
         If Sender2.Equals(Me.bsEnsenSekouTettou) Then
-            Me.bsEnsenSekouJyuudan.Position = Me.bsEnsenSekouTettou.Position
+            If Not (bsEnsenSekouJyuudan.Count - 1 = bsEnsenSekouJyuudan.Position AndAlso Me.bsEnsenSekouTettou.Position = bsEnsenSekouJyuudan.Position - 1) Then
+                Me.bsEnsenSekouJyuudan.Position = Me.bsEnsenSekouTettou.Position
+            End If
         ElseIf Sender2.Equals(Me.bsEnsenSekouJyuudan) Then
             ' The last tower row is kept hidden, so picking the last span row moves the tower
             ' selection one row up rather than onto the hidden row.
