@@ -158,9 +158,10 @@ Public Class FrmExportKinsen : Inherits Gslsn08.Win.Forms.Form_Cust : Implements
     Private Sub dgv_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvKinsenLine.CellLeave
         If Me.IsFormLoading = False Then
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-            dgv.CurrentCell.Style.SelectionBackColor = Color.FromArgb(CInt(dgv.CurrentCell.Style.BackColor.R), _
-                                                                      CInt(dgv.CurrentCell.Style.BackColor.G), _
-                                                                      CInt(dgv.CurrentCell.Style.BackColor.B))
+            dgv.CurrentCell.Style.SelectionBackColor = If(dgv.CurrentCell.Style.BackColor.IsEmpty, Color.Empty, _
+                                                          Color.FromArgb(CInt(dgv.CurrentCell.Style.BackColor.R), _
+                                                                         CInt(dgv.CurrentCell.Style.BackColor.G), _
+                                                                         CInt(dgv.CurrentCell.Style.BackColor.B)))
         End If
     End Sub
 #End Region
