@@ -636,6 +636,8 @@ EndRoutine:
             '失敗した時はテーブルを元に戻す(ロールバック)
             Me.dsDataMainte.EnsenSekouMaster.RejectChanges()
             Me.dsDataMainte.EnsenSekou.RejectChanges()
+            RemoveWrittenRows(drMaster)
+            RemoveWrittenRows(drTune)
 
             MessageBoxCust.Show(OleEx.Message, "SQLエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -647,6 +649,8 @@ EndRoutine:
             '失敗した時はテーブルを元に戻す(ロールバック)
             Me.dsDataMainte.EnsenSekouMaster.RejectChanges()
             Me.dsDataMainte.EnsenSekou.RejectChanges()
+            RemoveWrittenRows(drMaster)
+            RemoveWrittenRows(drTune)
 
             MessageBoxCust.Show(ex.Message, "一般エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -658,6 +662,13 @@ EndRoutine:
         End Try
 
     End Function
+
+    ''' <summary>Update済みで残った追加行をテーブルから取り除く</summary>
+    Private Sub RemoveWrittenRows(ByVal rows() As DataRow)
+        For Each r As DataRow In rows
+            If r.RowState <> DataRowState.Detached Then r.Table.Rows.Remove(r)
+        Next
+    End Sub
 
 #End Region
 
