@@ -401,7 +401,8 @@ Public Class FrmImportEnsen
             Dim drM As dsDataMainte.EnsenSekouMasterRow = CType(Me.dsDataMainte.EnsenSekouMaster.Rows(i), dsDataMainte.EnsenSekouMasterRow)
             ' Line names compare case-sensitively, control codes case-insensitively. Both matching
             ' is tested first, so it wins over either single match within one master row. The scan
-            ' stops at the first master row that matches any rule.
+            ' stops at the first master row that matches the line name; a match on the control code
+            ' alone goes on, so a later master row with the same line name still decides.
             If String.Compare(dr.LineName, drM.LineName, False) = 0 AndAlso _
             String.Compare(dr.ControlCode, drM.ControlCode, True) = 0 Then
                 '線路名が同一で、かつコントロールコードも同一の場合
@@ -414,7 +415,6 @@ Public Class FrmImportEnsen
                 dr.Duplicate = 20
                 dr.CheckImport = 1
                 dr.Bikou = ""
-                Exit For
             ElseIf String.Compare(dr.LineName, drM.LineName, False) = 0 Then
                 'コントロールコードが異なっていて、線路名が同一の場合
                 dr.Duplicate = 30

@@ -435,8 +435,8 @@ Public Class FrmImportKinsen
 
     ''' <summary>
     ''' Flags an import row against the registered masters. Line names are compared case-sensitively
-    ''' and control codes without regard to case. The first registered row that matches in any way
-    ''' decides the result, so a later row that matches both fields is not seen.
+    ''' and control codes without regard to case. A match on the control code alone does not end the
+    ''' search, so a later registered row that matches the line name still decides the result.
     ''' </summary>
     Private Sub DuplicationCheck(ByVal dr As dsDataMainte.KinsenSekouMasterImportRow)
 
@@ -456,7 +456,6 @@ Public Class FrmImportKinsen
                 dr.Duplicate = DuplicateTypeKinsen.ControlCode
                 dr.CheckImport = CheckState.Checked
                 dr.Bikou = ""
-                Exit For
             ElseIf String.Compare(dr.LineName, drBase.LineName, False) = 0 Then
                 '既存データと線路名重複
                 dr.Duplicate = DuplicateTypeKinsen.LineName
@@ -679,8 +678,10 @@ Public Class FrmImportKinsen
                 accessTran.Rollback()
             End If
 
-            ' RejectChanges drops the staged rows after a rollback, so the dataset matches the
-            ' database again and a retry stages the rows afresh.
+            ' The staged rows, including any the update already accepted, are dropped after a
+            ' rollback, so the dataset matches the database again and a retry stages the rows afresh.
+            RemoveStagedRows(Me.dsDataMainte.KinsenSekouMaster, newMasterRows)
+            RemoveStagedRows(Me.dsDataMainte.KinsenSekou, newLineRows)
             Me.dsDataMainte.KinsenSekouMaster.RejectChanges()
             Me.dsDataMainte.KinsenSekou.RejectChanges()
 
@@ -696,6 +697,8 @@ Public Class FrmImportKinsen
                 accessTran.Rollback()
             End If
 
+            RemoveStagedRows(Me.dsDataMainte.KinsenSekouMaster, newMasterRows)
+            RemoveStagedRows(Me.dsDataMainte.KinsenSekou, newLineRows)
             Me.dsDataMainte.KinsenSekouMaster.RejectChanges()
             Me.dsDataMainte.KinsenSekou.RejectChanges()
 
@@ -713,6 +716,14 @@ Public Class FrmImportKinsen
         End Try
 
     End Function
+
+    Private Sub RemoveStagedRows(ByVal table As DataTable, ByVal rows As DataRow())
+        For Each r As DataRow In rows
+            If r.RowState <> DataRowState.Detached Then
+                table.Rows.Remove(r)
+            End If
+        Next
+    End Sub
 
 
 #End Region
