@@ -43,7 +43,10 @@ Public Class FrmImportEnsen
 
         ' Must run after both Fill calls, because the next free keys and the duplicate check are
         ' read from the filled EnsenSekou and EnsenSekouMaster tables.
-        LoadExportData()
+        If Not LoadExportData() Then
+            Me.Close()
+            Exit Sub
+        End If
 
 
         'チェックボックスの仕様変更
@@ -385,8 +388,7 @@ Public Class FrmImportEnsen
         Catch ex As Exception
             'セーブデータの読込に失敗しました。
             MessageBoxCust.Show("セーブデータの読み込みに失敗しました。" & System.Environment.NewLine & System.Environment.NewLine & ex.Message, "セーブデータのオープンエラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ' Frm_Load continues either way, so the grid shows whatever rows were loaded before
-            ' the failure.
+            ' Frm_Load then closes the form, so rows loaded before the failure are not imported.
             Return False
 
         End Try

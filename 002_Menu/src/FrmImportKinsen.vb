@@ -73,7 +73,10 @@ Public Class FrmImportKinsen
         Me.taKinsenSekou.Fill(Me.dsDataMainte.KinsenSekou)
         Me.taKinsenSekouMaster.Fill(Me.dsDataMainte.KinsenSekouMaster)
 
-        LoadExportData()
+        If Not LoadExportData() Then
+            Me.Close()
+            Exit Sub
+        End If
 
         ' Once these values are set, a CheckImport of 1 or 0 shows as checked or unchecked, since
         ' CheckState.Checked is 1 and Unchecked is 0. AllCheckChange reads the cells back as

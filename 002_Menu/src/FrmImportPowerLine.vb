@@ -45,7 +45,10 @@ Public Class FrmImportPowerLine
         ' Fill must run before LoadExportData, because both key numbering and the duplicate check
         ' read PowerLineData.
         Me.taPowerLine.Fill(Me.dsDataMainte.PowerLineData)
-        Me.LoadExportData()
+        If Not Me.LoadExportData() Then
+            Me.Close()
+            Exit Sub
+        End If
 
         ' CheckImport holds 0 or 1, which match CheckState.Unchecked and CheckState.Checked. These
         ' mappings let the check column show those numbers as box states.
