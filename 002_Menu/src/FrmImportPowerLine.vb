@@ -412,13 +412,13 @@ Public Class FrmImportPowerLine
     ''' <param name="dr">確認データ行</param>
     ''' <remarks></remarks>
     Private Sub DuplicationCheck(ByVal dr As dsDataMainte.PowerLineImportDataRow)
-        ' Duplicates are detected by joining 種別 and the サイズ text, e.g. "ABC" and 160 give
-        ' "ABC160". The comparison is case-sensitive.
-        Dim targetValue As String = dr.種別 & dr.サイズ.ToString()
+        ' Duplicates are detected by joining 種別, a tab and the サイズ text, as
+        ' FrmImportPowerLineEdit does. The comparison is case-sensitive.
+        Dim targetValue As String = dr.種別 & ControlChars.Tab & dr.サイズ.ToString()
         Dim baseValue As String = ""
         For i As Integer = 0 To Me.dsDataMainte.PowerLineData.Rows.Count - 1
             baseValue = Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.種別Column).ToString() _
-                                & Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.サイズColumn).ToString()
+                                & ControlChars.Tab & Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.サイズColumn).ToString()
             If String.Compare(baseValue, targetValue, False) = 0 Then
                 dr.Duplicate = True
                 dr.CheckImport = 0

@@ -78,14 +78,14 @@ Public Class FrmImportPowerLineEdit
     End Sub
 
     Private Function DuplicationCheck() As Boolean
-        ' The key is the type name followed by the size as text, e.g. name "ABC" with size 22
-        ' gives "ABC22"; other rows are compared the same way.
-        Dim searchValue As String = Me.txtSyubetsu.Text + Me._drCurrentImport.サイズ.ToString()
+        ' The key is the type name, a tab, then the size as text, e.g. name "ABC" with size 22
+        ' gives "ABC" + Tab + "22"; other rows are compared the same way.
+        Dim searchValue As String = Me.txtSyubetsu.Text + ControlChars.Tab + Me._drCurrentImport.サイズ.ToString()
         Dim compareValue As String = ""
 
         Dim i As Integer
         For i = 0 To Me.dsDataMainte.PowerLineData.Rows.Count - 1
-            compareValue = Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.種別Column).ToString() + Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.サイズColumn).ToString()
+            compareValue = Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.種別Column).ToString() + ControlChars.Tab + Me.dsDataMainte.PowerLineData.Rows(i).Item(Me.dsDataMainte.PowerLineData.サイズColumn).ToString()
 
             ' The comparison is case-sensitive, so names differing only in letter case count as
             ' different.
@@ -103,7 +103,7 @@ Public Class FrmImportPowerLineEdit
         Next
 
         For i = 0 To Me.dsDataMainte.PowerLineImportData.Rows.Count - 1
-            compareValue = Me.dsDataMainte.PowerLineImportData.Rows(i).Item(Me.dsDataMainte.PowerLineImportData.種別Column).ToString() + Me.dsDataMainte.PowerLineImportData.Rows(i).Item(Me.dsDataMainte.PowerLineImportData.サイズColumn).ToString()
+            compareValue = Me.dsDataMainte.PowerLineImportData.Rows(i).Item(Me.dsDataMainte.PowerLineImportData.種別Column).ToString() + ControlChars.Tab + Me.dsDataMainte.PowerLineImportData.Rows(i).Item(Me.dsDataMainte.PowerLineImportData.サイズColumn).ToString()
 
             ' Skip the row being edited, or keeping its current name would always match itself and
             ' be reported as a duplicate.
