@@ -407,12 +407,12 @@ Public Class FrmImportWireRope
     ''' <remarks></remarks>
     Private Sub DuplicationCheck(ByVal dr As dsDataMainte.WireRopeImportDataRow)
         '種別・線種・径をつなげて比較する(FrmImportWireRopeEditと同じ)
-        Dim targetValue As String = dr.種別 & dr.線種.ToString() & dr.径.ToString()
+        Dim targetValue As String = dr.種別 & ControlChars.Tab & dr.線種.ToString() & ControlChars.Tab & dr.径.ToString()
         Dim baseValue As String = ""
         For i As Integer = 0 To Me.dsDataMainte.WireRopeData.Rows.Count - 1
             baseValue = Me.dsDataMainte.WireRopeData.Rows(i).Item(Me.dsDataMainte.WireRopeData.種別Column).ToString() _
-                                & Me.dsDataMainte.WireRopeData.Rows(i).Item(Me.dsDataMainte.WireRopeData.線種Column).ToString() _
-                                & Me.dsDataMainte.WireRopeData.Rows(i).Item(Me.dsDataMainte.WireRopeData.径Column).ToString()
+                                & ControlChars.Tab & Me.dsDataMainte.WireRopeData.Rows(i).Item(Me.dsDataMainte.WireRopeData.線種Column).ToString() _
+                                & ControlChars.Tab & Me.dsDataMainte.WireRopeData.Rows(i).Item(Me.dsDataMainte.WireRopeData.径Column).ToString()
             If String.Compare(baseValue, targetValue, False) = 0 Then
                 dr.Duplicate = True
                 dr.CheckImport = 0

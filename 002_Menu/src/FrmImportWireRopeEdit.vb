@@ -70,16 +70,16 @@ Public Class FrmImportWireRopeEdit
         Dim strSenshu As String = _drCurrentImport.線種.ToString
         Dim decKei As Decimal = _drCurrentImport.径
 
-        ' The three values are joined without a separator. For example, "R1", "X" and 12.5 give
-        ' "R1X12.5".
-        Dim comp1 As String = strShubetsu & strSenshu & decKei.ToString '重複チェックキー
+        ' The three values are joined with a tab between them. For example, "R1", 5 and 12.5 give
+        ' "R1", "5" and "12.5" separated by tabs.
+        Dim comp1 As String = strShubetsu & ControlChars.Tab & strSenshu & ControlChars.Tab & decKei.ToString '重複チェックキー
         Dim comp2 As String = "" '比較用キー
 
         'DBに登録済みのデータと重複していないか
         For i As Integer = 0 To dsDataMainte.WireRopeData.Rows.Count - 1
             comp2 = dsDataMainte.WireRopeData.Rows(i).Item(dsDataMainte.WireRopeData.種別Column).ToString _
-                & dsDataMainte.WireRopeData.Rows(i).Item(dsDataMainte.WireRopeData.線種Column).ToString _
-                & dsDataMainte.WireRopeData.Rows(i).Item(dsDataMainte.WireRopeData.径Column).ToString
+                & ControlChars.Tab & dsDataMainte.WireRopeData.Rows(i).Item(dsDataMainte.WireRopeData.線種Column).ToString _
+                & ControlChars.Tab & dsDataMainte.WireRopeData.Rows(i).Item(dsDataMainte.WireRopeData.径Column).ToString
             ' String.Compare is case-sensitive, so names that differ only in case are not treated
             ' as duplicates.
             If String.Compare(comp2, comp1) = 0 Then
@@ -93,8 +93,8 @@ Public Class FrmImportWireRopeEdit
         'すでにインポートされているデータと重複していないか
         For i As Integer = 0 To dsDataMainte.WireRopeImportData.Rows.Count - 1
             comp2 = dsDataMainte.WireRopeImportData.Rows(i).Item(dsDataMainte.WireRopeImportData.種別Column).ToString _
-                & dsDataMainte.WireRopeImportData.Rows(i).Item(dsDataMainte.WireRopeImportData.線種Column).ToString _
-                & dsDataMainte.WireRopeImportData.Rows(i).Item(dsDataMainte.WireRopeImportData.径Column).ToString
+                & ControlChars.Tab & dsDataMainte.WireRopeImportData.Rows(i).Item(dsDataMainte.WireRopeImportData.線種Column).ToString _
+                & ControlChars.Tab & dsDataMainte.WireRopeImportData.Rows(i).Item(dsDataMainte.WireRopeImportData.径Column).ToString
 
             'インポートテーブルの自分自身のデータとの比較にならなければ（もともとの種別名の比較にならなければ）
             If _drCurrentImport.Equals(dsDataMainte.WireRopeImportData.Rows(i)) = False Then
