@@ -293,44 +293,54 @@ Public Class FrmRestore
 
         ' Collects the names of the kinds whose selected file could not be found.
         Dim reslutMsg As String = ""
-        ' Creates the data folder so the copy has a destination even when no current data exists.
-        If Not IO.Directory.Exists(PLCDataDirPath) Then
-            IO.Directory.CreateDirectory(PLCDataDirPath)
-        End If
-
-        If Not String.IsNullOrEmpty(txtWireRopeReference.Text) Then
-            ' The file is checked again because it may have been moved or deleted after it was
-            ' selected.
-            If IO.File.Exists(txtWireRopeReference.Text) Then
-                IO.File.Copy(txtWireRopeReference.Text, WireMdbPath, True)
-            Else
-                reslutMsg += "【ワイヤ・ロープ】"
+        Try
+            ' Creates the data folder so the copy has a destination even when no current data
+            ' exists.
+            If Not IO.Directory.Exists(PLCDataDirPath) Then
+                IO.Directory.CreateDirectory(PLCDataDirPath)
             End If
-        End If
 
-        If Not String.IsNullOrEmpty(txtPowerLineReference.Text) Then
-            If IO.File.Exists(txtPowerLineReference.Text) Then
-                IO.File.Copy(txtPowerLineReference.Text, PLMdbPath, True)
-            Else
-                reslutMsg += "【電力線】"
+            If Not String.IsNullOrEmpty(txtWireRopeReference.Text) Then
+                ' The file is checked again because it may have been moved or deleted after it was
+                ' selected.
+                If IO.File.Exists(txtWireRopeReference.Text) Then
+                    IO.File.Copy(txtWireRopeReference.Text, WireMdbPath, True)
+                Else
+                    reslutMsg += "【ワイヤ・ロープ】"
+                End If
             End If
-        End If
 
-        If Not String.IsNullOrEmpty(txtEnsenReference.Text) Then
-            If IO.File.Exists(txtEnsenReference.Text) Then
-                IO.File.Copy(txtEnsenReference.Text, EnsenSekouMdbPath, True)
-            Else
-                reslutMsg += "【延線施工】"
+            If Not String.IsNullOrEmpty(txtPowerLineReference.Text) Then
+                If IO.File.Exists(txtPowerLineReference.Text) Then
+                    IO.File.Copy(txtPowerLineReference.Text, PLMdbPath, True)
+                Else
+                    reslutMsg += "【電力線】"
+                End If
             End If
-        End If
 
-        If Not String.IsNullOrEmpty(txtKinsenReference.Text) Then
-            If IO.File.Exists(txtKinsenReference.Text) Then
-                IO.File.Copy(txtKinsenReference.Text, KinsenSekouMdbPath, True)
-            Else
-                reslutMsg += "【緊線施工】"
+            If Not String.IsNullOrEmpty(txtEnsenReference.Text) Then
+                If IO.File.Exists(txtEnsenReference.Text) Then
+                    IO.File.Copy(txtEnsenReference.Text, EnsenSekouMdbPath, True)
+                Else
+                    reslutMsg += "【延線施工】"
+                End If
             End If
-        End If
+
+            If Not String.IsNullOrEmpty(txtKinsenReference.Text) Then
+                If IO.File.Exists(txtKinsenReference.Text) Then
+                    IO.File.Copy(txtKinsenReference.Text, KinsenSekouMdbPath, True)
+                Else
+                    reslutMsg += "【緊線施工】"
+                End If
+            End If
+
+        Catch ex As Exception
+
+            MessageBoxCust.Show(ex.Message, "ファイルの復元に失敗しました。", _
+                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+
+        End Try
 
         ' Selected files that still existed have already been copied over the data files at this
         ' point, so a missing file does not undo the others. Returning False keeps the dialog
