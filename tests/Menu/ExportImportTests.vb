@@ -213,6 +213,7 @@ Public Class ExportImportTests
             NewDatabases()
             Databases.Execute(PowerLine, insert, "HDCC", 5)
             Databases.Execute(PowerLine, insert, "ACSR", 200)
+            Databases.Execute(PowerLine, insert, "ACSR10", 0)
             Dim bikou() As String = Nothing
             Dim a As Answers = Import(New FrmImportPowerLine(CType(ReadExport(file), ClsPowerLineSave)),
                 Sub(f As FrmImportPowerLine)
@@ -227,7 +228,7 @@ Public Class ExportImportTests
             Assert.Equal({"1", "0登録済みデータ"}, bikou)
             Assert.Equal({"この項目は既に登録されています。", "インポート項目が選択されていません。項目を選択してください。",
                           "選択項目を既存データにインポートします。よろしいですか？", "選択項目のインポートが完了しました。電力線の「登録・変更」より確認してください。"}, a.Messages)
-            Assert.Equal({"1HDCC5", "2ACSR200", "3ACSR100"}, Databases.Query(PowerLine, "SELECT * FROM PowerLineData ORDER BY Key").Rows.Cast(Of DataRow).Select(Function(r) r("Key").ToString() & r("種別").ToString() & r("サイズ").ToString()))
+            Assert.Equal({"1HDCC/5", "2ACSR/200", "3ACSR10/0", "4ACSR/100"}, Databases.Query(PowerLine, "SELECT * FROM PowerLineData ORDER BY Key").Rows.Cast(Of DataRow).Select(Function(r) r("Key").ToString() & r("種別").ToString() & "/" & r("サイズ").ToString()))
         End Using
     End Sub
 
@@ -273,6 +274,70 @@ Public Class ExportImportTests
     End Sub
 
     <Fact>
+    Public Sub ImportFailingOnTheTowersCanBeRetried()
+        Using w As New WorkDir
+            Databases.Make()
+            Databases.SeedKinsenLine("緊A", "K1")
+            Databases.SeedEnsenLine("延A", "E1")
+            Dim kFile As String = IO.Path.Combine(w.Path, "k.pkme")
+            Dim eFile As String = IO.Path.Combine(w.Path, "e.peme")
+            Export("緊線施工", kFile, Ticks(0))
+            Export("延線施工", eFile, Ticks(0))
+            NewDatabases()
+            '鉄塔の書き込みが一度だけ断られる
+            Dim retry As Func(Of String, Action(Of Form)) =
+                Function(db) Sub(f)
+                                 Dim table As String = IO.Path.GetFileNameWithoutExtension(db)
+                                 Databases.Execute(Databases.Dir & db, "CREATE TRIGGER Refuse BEFORE INSERT ON " & table & " BEGIN SELECT RAISE(ABORT, 'refused'); END")
+                                 f.Controls.Find("btnImport", True).Cast(Of Button).Single().PerformClick()
+                                 Databases.Execute(Databases.Dir & db, "DROP TRIGGER Refuse")
+                                 f.Controls.Find("btnImport", True).Cast(Of Button).Single().PerformClick()
+                                 f.Close()
+                             End Sub
+            Dim k As Answers = Import(New FrmImportKinsen(CType(ReadExport(kFile), ClsKinsenSekouSave)), retry("KinsenSekou.mdb"),
+                                      DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
+            Dim e As Answers = Import(New FrmImportEnsen(CType(ReadExport(eFile), ClsEnsenSekouSave)), retry("EnsenSekou.mdb"),
+                                      DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
+            Assert.Equal("選択項目のインポートが完了しました。緊線施工の「登録・変更」より確認してください。", k.Messages.Last())
+            Assert.Equal("選択項目のインポートが完了しました。延線施工の「登録・変更」より確認してください。", e.Messages.Last())
+            Assert.Equal({"緊A"}, Column("KinsenSekou.mdb", "SELECT * FROM Master", "LineName"))
+            Assert.Equal({"T1", "T2", "T3"}, Column("KinsenSekou.mdb", "SELECT * FROM KinsenSekou ORDER BY No", "TettouNo"))
+            Assert.Equal({"延A"}, Column("EnsenSekou.mdb", "SELECT * FROM Master", "LineName"))
+            Assert.Equal({"E1", "E2", "E3"}, Column("EnsenSekou.mdb", "SELECT * FROM EnsenSekou ORDER BY No", "TettouNo"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ALineWhoseNameIsRegisteredIsNotTickedThoughItsCodeMatchesAnotherLine()
+        Using w As New WorkDir
+            Databases.Make()
+            Databases.SeedKinsenLine("緊A", "K1")
+            Databases.SeedEnsenLine("延A", "E1")
+            Dim kFile As String = IO.Path.Combine(w.Path, "k.pkme")
+            Dim eFile As String = IO.Path.Combine(w.Path, "e.peme")
+            Export("緊線施工", kFile, Ticks(0))
+            Export("延線施工", eFile, Ticks(0))
+            NewDatabases()
+            Databases.SeedKinsenLine("緊X", "K1")
+            Databases.SeedKinsenLine("緊A", "K7")
+            Databases.SeedEnsenLine("延X", "E1")
+            Databases.SeedEnsenLine("延A", "E7")
+            Dim marks As New List(Of String)
+            Import(New FrmImportKinsen(CType(ReadExport(kFile), ClsKinsenSekouSave)),
+                   Sub(f As FrmImportKinsen)
+                       marks.AddRange(f.dsDataMainte.KinsenSekouMasterImport.Rows.Cast(Of dsDataMainte.KinsenSekouMasterImportRow)().Select(Function(r) r.LineName & r.CheckImport & r.Bikou))
+                       f.Close()
+                   End Sub)
+            Import(New FrmImportEnsen(CType(ReadExport(eFile), ClsEnsenSekouSave)),
+                   Sub(f As FrmImportEnsen)
+                       marks.AddRange(f.dsDataMainte.EnsenSekouMasterImport.Rows.Cast(Of dsDataMainte.EnsenSekouMasterImportRow)().Select(Function(r) r.LineName & r.CheckImport & r.Bikou))
+                       f.Close()
+                   End Sub)
+            Assert.Equal({"緊A0登録済みデータ", "延A0登録済みデータ"}, marks)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExportedLineIsViewedWithItsTowers()
         Using w As New WorkDir
             Databases.Make()
@@ -290,6 +355,28 @@ Public Class ExportImportTests
                    End Sub,
                    DialogResult.OK)
             Assert.Equal({"T1", "T2", "T3"}, towers)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnsenLineIsViewedAndItsLastSpanStaysSelected()
+        Using w As New WorkDir
+            Databases.Make()
+            Databases.SeedEnsenLine("延A", "E1")
+            Dim seen As String = Nothing
+            Export("延線施工",
+                   Sub(f)
+                       Dim ex As FrmExportEnsen = CType(f, FrmExportEnsen)
+                       ex.dgvEnsenLine.CurrentCell = ex.dgvEnsenLine(1, 0)
+                       ex.tsmLineView.PerformClick()
+                   End Sub,
+                   Sub(view As FrmEnsenLineView)
+                       view.dgvJyuudan.CurrentCell = view.dgvJyuudan(view.dgvJyuudan.CurrentCell.ColumnIndex, 2)
+                       seen = view.bsEnsenSekouTettou.Position & "," & view.bsEnsenSekouJyuudan.Position
+                       view.Close()
+                   End Sub,
+                   DialogResult.OK)
+            Assert.Equal("1,2", seen)
         End Using
     End Sub
 

@@ -365,6 +365,7 @@ Public Class KinsenTests
             Databases.SeedKinsenLine("線A", "C1")
             Dim afterInsert() As String = Nothing
             Dim afterDelete() As String = Nothing
+            Dim insertBelowDeleted() As String = Nothing
             Dim spans As Func(Of FrmKinsenMain, String()) =
                 Function(m) m.dgvTettou.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("No").Value.ToString() & ":" & m.dgvJyuudan("鉄塔～鉄塔", r.Index).Value.ToString()).ToArray()
             RunTop(
@@ -377,11 +378,15 @@ Public Class KinsenTests
                     main.dgvTettou.CurrentCell = main.dgvTettou("鉄塔番号", 2)
                     main.btnRowDelete.PerformClick()
                     afterDelete = spans(main)
+                    main.dgvTettou.CurrentCell = main.dgvTettou("鉄塔番号", 2)
+                    main.btnRowInsert.PerformClick()
+                    insertBelowDeleted = spans(main)
                     main.btnClose.PerformClick()
                 End Sub,
                 DialogResult.Yes, DialogResult.Yes)
             Assert.Equal({"1:", "2:T1～TX", "3:TX～T2", "4:T2～T3"}, afterInsert)
             Assert.Equal({"1:", "2:T1～TX", "3:TX～T3"}, afterDelete)
+            Assert.Equal({"1:", "2:T1～TX", "3:TX～", "4:～T3"}, insertBelowDeleted)
         End Using
     End Sub
 
