@@ -3,11 +3,11 @@
 # databases under C:/PLCData/ made from the shipped schema where they are missing.
 set -e
 cd "$(dirname "$0")"
-dotnet build 002_Menu/src/Menu.vbproj -v q -nologo
+dotnet build Menu/src/Menu.vbproj -v q -nologo
 mkdir -p "run/C:/PLCData"
 for s in schema/*.sql; do
   f="run/C:/PLCData/$(basename "$s" .sql).mdb"
   [ -f "$f" ] || sqlite3 "$f" < "$s"
 done
 cd run
-exec mono ../002_Menu/src/bin/Debug/Menu.exe
+exec mono ../Menu/src/bin/Debug/Menu.exe
