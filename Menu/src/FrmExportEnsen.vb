@@ -301,7 +301,7 @@ Public Class FrmExportEnsen
         If Me.IsFormLoading = False Then
 
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-            dgv.CurrentCell.Style.SelectionBackColor = Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+            dgv.CurrentCell.Style.SelectionBackColor = Color.FromArgb(230, 255, 255)
 
         End If
 

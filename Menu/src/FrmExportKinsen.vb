@@ -159,9 +159,9 @@ Public Class FrmExportKinsen : Inherits Gslsn08.Win.Forms.Form_Cust : Implements
         If Me.IsFormLoading = False Then
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
             dgv.CurrentCell.Style.SelectionBackColor = If(dgv.CurrentCell.Style.BackColor.IsEmpty, Color.Empty, _
-                                                          Color.FromArgb(CInt(dgv.CurrentCell.Style.BackColor.R), _
-                                                                         CInt(dgv.CurrentCell.Style.BackColor.G), _
-                                                                         CInt(dgv.CurrentCell.Style.BackColor.B)))
+                                                          Color.FromArgb(dgv.CurrentCell.Style.BackColor.R, _
+                                                                         dgv.CurrentCell.Style.BackColor.G, _
+                                                                         dgv.CurrentCell.Style.BackColor.B))
         End If
     End Sub
 #End Region

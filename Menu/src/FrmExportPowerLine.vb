@@ -130,7 +130,7 @@ Public Class FrmExportPowerLine
 
     Private Sub dgvPowerLineData_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPowerLine.CellEnter
         If Me.IsFormLoading = False Then
-            Me.dgvPowerLine.CurrentCell.Style.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+            Me.dgvPowerLine.CurrentCell.Style.SelectionBackColor = System.Drawing.Color.FromArgb(230, 255, 255)
         End If
 
     End Sub

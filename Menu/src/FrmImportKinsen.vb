@@ -265,7 +265,7 @@ Public Class FrmImportKinsen
         ' During load the grid can set the current cell while binding, and these handlers are
         ' skipped until binding is finished.
         If Me.IsFormLoading Then Return
-        Me.dgvKinsenLine.CurrentCell.Style.SelectionBackColor = Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.dgvKinsenLine.CurrentCell.Style.SelectionBackColor = Color.FromArgb(230, 255, 255)
     End Sub
 
     Private Sub dgvKinsenLine_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvKinsenLine.CellLeave

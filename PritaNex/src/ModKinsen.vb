@@ -481,7 +481,7 @@ ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     '変換関数********************
     Private Function ConversionFromDgrToDr(ByVal dgvRow As DataGridViewRow) As DataRow
         ' The grid must be bound through a DataTable or DataView. Otherwise the cast fails.
-        ConversionFromDgrToDr = CType(CType(dgvRow.DataBoundItem, DataRowView).Row, DataRow)
+        ConversionFromDgrToDr = CType(dgvRow.DataBoundItem, DataRowView).Row
     End Function
     '****************************
 
