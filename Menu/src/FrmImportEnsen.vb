@@ -373,7 +373,7 @@ Public Class FrmImportEnsen
                 drm.ControlCode = dtM.Rows(iM).Item(Me.dsDataMainte.EnsenSekouMasterImport.ControlCodeColumn.ColumnName).ToString
                 ' Reset to 0 before the check, because DuplicationCheck treats a Duplicate still 0
                 ' after the scan as a row with no match.
-                drm.Duplicate = 0                                                                   'コントロールコード、キー、線路名
+                drm.Duplicate = DuplicateTypeEnsen.None                                             'コントロールコード、キー、線路名
 
                 DuplicationCheck(drm)                                                               '重複チェック
 
@@ -408,18 +408,18 @@ Public Class FrmImportEnsen
             If String.Compare(dr.LineName, drM.LineName, False) = 0 AndAlso _
             String.Compare(dr.ControlCode, drM.ControlCode, True) = 0 Then
                 '線路名が同一で、かつコントロールコードも同一の場合
-                dr.Duplicate = 10
+                dr.Duplicate = DuplicateTypeEnsen.LineName_ControlCode
                 dr.CheckImport = 0
                 dr.Bikou = "登録済みデータ"
                 Exit For
             ElseIf String.Compare(dr.ControlCode, drM.ControlCode, True) = 0 Then
                 '線路名が異なっていて、コントロールコードが同一の場合
-                dr.Duplicate = 20
+                dr.Duplicate = DuplicateTypeEnsen.ControlCode
                 dr.CheckImport = 1
                 dr.Bikou = ""
             ElseIf String.Compare(dr.LineName, drM.LineName, False) = 0 Then
                 'コントロールコードが異なっていて、線路名が同一の場合
-                dr.Duplicate = 30
+                dr.Duplicate = DuplicateTypeEnsen.LineName
                 dr.CheckImport = 0
                 dr.Bikou = "登録済みデータ"
                 Exit For
@@ -427,9 +427,9 @@ Public Class FrmImportEnsen
         Next
 
         ' 0 here means no master row matched, so the row is new and checked by default.
-        If dr.Duplicate = 0 Then
+        If dr.Duplicate = DuplicateTypeEnsen.None Then
             'どれにも該当しなかった場合（新規レコードの場合）
-            dr.Duplicate = 0
+            dr.Duplicate = DuplicateTypeEnsen.None
             dr.CheckImport = 1
             dr.Bikou = ""
         End If
@@ -478,7 +478,7 @@ Public Class FrmImportEnsen
                 ' A row whose control code alone clashes gets a fresh code on both the master row
                 ' and all its line rows, so the imported line keeps its own set of line rows
                 ' instead of joining the existing line's.
-                If drIMPORT.Duplicate = 20 Then                                         'コントロールコードのみが重複している場合
+                If drIMPORT.Duplicate = DuplicateTypeEnsen.ControlCode Then             'コントロールコードのみが重複している場合
                     '延線施工マスターとインポートされる延線とでコントロールコードが被っている場合、インポートする延線のコントロールコードを新規作成
 
                     newControlCode = CreateNewControlCode()                                     '新しいコントロールコードの作成(同じコントロールコード以外のコントロールコードを作成)

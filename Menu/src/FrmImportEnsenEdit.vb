@@ -69,9 +69,9 @@ Public Class FrmImportEnsenEdit
             Select Case _drCurrentImport.Duplicate
 
                 Case 30
-                    _drCurrentImport.Duplicate = 0
+                    _drCurrentImport.Duplicate = DuplicateTypeEnsen.None
                 Case 10
-                    _drCurrentImport.Duplicate = 20
+                    _drCurrentImport.Duplicate = DuplicateTypeEnsen.ControlCode
             End Select
             
             _drCurrentImport.Bikou = ""

@@ -413,7 +413,7 @@ Public Class FrmImportKinsen
                 newMasterDr.ControlCode = dtKinsenMaster.Rows(i)(Me.dsDataMainte.KinsenSekouMasterImport.ControlCodeColumn.ColumnName).ToString
                 ' Duplicate is preset to 0 so that a value of 0 after DuplicationCheck's loop
                 ' means no registered row matched.
-                newMasterDr.Duplicate = 0
+                newMasterDr.Duplicate = DuplicateTypeKinsen.None
 
                 DuplicationCheck(newMasterDr)
 
@@ -468,7 +468,7 @@ Public Class FrmImportKinsen
             End If
         Next
 
-        If dr.Duplicate = 0 Then
+        If dr.Duplicate = DuplicateTypeKinsen.None Then
             dr.Duplicate = DuplicateTypeKinsen.None
             dr.CheckImport = CheckState.Checked
             dr.Bikou = ""

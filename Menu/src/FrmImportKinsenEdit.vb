@@ -40,9 +40,9 @@ Public Class FrmImportKinsenEdit
                 ' left unchanged.
                 Select Case _drCurrentImport.Duplicate
                     Case 30
-                        _drCurrentImport.Duplicate = 0
+                        _drCurrentImport.Duplicate = DuplicateTypeKinsen.None
                     Case 10
-                        _drCurrentImport.Duplicate = 20
+                        _drCurrentImport.Duplicate = DuplicateTypeKinsen.ControlCode
                 End Select
                 _drCurrentImport.Bikou = ""
                 _drCurrentImport.EndEdit()
