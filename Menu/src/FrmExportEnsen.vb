@@ -319,10 +319,9 @@ Public Class FrmExportEnsen
         If Me.IsFormLoading = False Then
 
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-            Dim defColor As Color
-            ' defColor is the default Color (Color.Empty), which clears this cell's override so
-            ' the grid's own selection colour applies again.
-            dgv.CurrentCell.Style.SelectionBackColor = defColor
+            ' Color.Empty clears this cell's override so the grid's own selection colour applies
+            ' again.
+            dgv.CurrentCell.Style.SelectionBackColor = Color.Empty
 
         End If
 

@@ -221,10 +221,8 @@ Public Class FrmExportWireRope
     ''' <remarks></remarks>
     Private Sub dgvWireRope_CellLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvWireRope.CellLeave
         If Me.IsFormLoading = False Then
-            Dim nomal_color As Color
-            ' An unset Color is Color.Empty, which makes the cell fall back to the grid's
-            ' RowsDefaultCellStyle selection color.
-            dgvWireRope.CurrentCell.Style.SelectionBackColor = nomal_color
+            ' Color.Empty makes the cell fall back to the grid's RowsDefaultCellStyle selection color.
+            dgvWireRope.CurrentCell.Style.SelectionBackColor = Color.Empty
         End If
     End Sub
 
