@@ -41,7 +41,7 @@ Public Class FrmBackup
     '==========================================================================================
     '   処理概要    :   保存先の参照ボタンクリック時の処理
     '==========================================================================================
-    Private Sub btnWireRopeReference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveDirectryReference.Click
+    Private Sub btnSaveDirectryReference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveDirectryReference.Click
 
         Using fbd As New FolderBrowserDialog
             fbd.Description = "ファイルの保存先を選択してください。"

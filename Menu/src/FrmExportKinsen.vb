@@ -76,12 +76,12 @@ Public Class FrmExportKinsen : Inherits Gslsn08.Win.Forms.Form_Cust : Implements
         Me.AllCheckChange()
     End Sub
 
-    Private Sub btnExprot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
         Me.Export()
     End Sub
 
 #Region "閉じるボタンの処理"
-    Private Sub SubbtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 #End Region

@@ -57,13 +57,13 @@ Public Class FrmExportPowerLine
 
 #Region "ボタンイベント"
 
-    Private Sub btnExprot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
 
         Me.Export()
 
     End Sub
 
-    Private Sub btnCancelbtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
@@ -147,7 +147,7 @@ Public Class FrmExportPowerLine
 
 #End Region
 
-    Private Sub dgvProgramView_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvPowerLine.MouseDown
+    Private Sub dgvPowerLine_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvPowerLine.MouseDown
 
         If Me.dgvPowerLine.Focused = False Then
             Me.dgvPowerLine.Select()

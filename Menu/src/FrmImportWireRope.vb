@@ -144,9 +144,9 @@ Public Class FrmImportWireRope
 
 #End Region
 
-#Region " btnCancelbtnCancel_Click"
+#Region " btnClose_Click"
 
-    Private Sub btnCancelbtnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
             Handles btnClose.Click
 
         Me.Close()

@@ -115,7 +115,7 @@ Public Class FrmMain
     End Sub
 
     ''' <summary>「インポート」ボタンクリック時のイベント</summary>
-    Private Sub btnInport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
+    Private Sub btnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
 
         'ファイルオープン
         Dim obj As Object = Nothing

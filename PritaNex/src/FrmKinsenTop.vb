@@ -258,7 +258,7 @@ Public Class FrmKinsenTop
   '        ：e : イベントに関連するデータ
   ' 返り値：なし
   '****************************************************************************
-  Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+  Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
     ' Closing raises FormClosing, which sets DialogResult from _reNew.
     Me.Close()
   End Sub
