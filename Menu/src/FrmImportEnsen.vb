@@ -638,8 +638,8 @@ EndRoutine:
             '失敗した時はテーブルを元に戻す(ロールバック)
             Me.dsDataMainte.EnsenSekouMaster.RejectChanges()
             Me.dsDataMainte.EnsenSekou.RejectChanges()
-            RemoveWrittenRows(drMaster)
-            RemoveWrittenRows(drTune)
+            ModIO.RemoveStagedRows(drMaster)
+            ModIO.RemoveStagedRows(drTune)
 
             MessageBoxCust.Show(OleEx.Message, "SQLエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -651,8 +651,8 @@ EndRoutine:
             '失敗した時はテーブルを元に戻す(ロールバック)
             Me.dsDataMainte.EnsenSekouMaster.RejectChanges()
             Me.dsDataMainte.EnsenSekou.RejectChanges()
-            RemoveWrittenRows(drMaster)
-            RemoveWrittenRows(drTune)
+            ModIO.RemoveStagedRows(drMaster)
+            ModIO.RemoveStagedRows(drTune)
 
             MessageBoxCust.Show(ex.Message, "一般エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -664,13 +664,6 @@ EndRoutine:
         End Try
 
     End Function
-
-    ''' <summary>Update済みで残った追加行をテーブルから取り除く</summary>
-    Private Sub RemoveWrittenRows(ByVal rows() As DataRow)
-        For Each r As DataRow In rows
-            If r.RowState <> DataRowState.Detached Then r.Table.Rows.Remove(r)
-        Next
-    End Sub
 
 #End Region
 

@@ -683,8 +683,8 @@ Public Class FrmImportKinsen
 
             ' The staged rows, including any the update already accepted, are dropped after a
             ' rollback, so the dataset matches the database again and a retry stages the rows afresh.
-            RemoveStagedRows(Me.dsDataMainte.KinsenSekouMaster, newMasterRows)
-            RemoveStagedRows(Me.dsDataMainte.KinsenSekou, newLineRows)
+            ModIO.RemoveStagedRows(newMasterRows)
+            ModIO.RemoveStagedRows(newLineRows)
             Me.dsDataMainte.KinsenSekouMaster.RejectChanges()
             Me.dsDataMainte.KinsenSekou.RejectChanges()
 
@@ -700,8 +700,8 @@ Public Class FrmImportKinsen
                 accessTran.Rollback()
             End If
 
-            RemoveStagedRows(Me.dsDataMainte.KinsenSekouMaster, newMasterRows)
-            RemoveStagedRows(Me.dsDataMainte.KinsenSekou, newLineRows)
+            ModIO.RemoveStagedRows(newMasterRows)
+            ModIO.RemoveStagedRows(newLineRows)
             Me.dsDataMainte.KinsenSekouMaster.RejectChanges()
             Me.dsDataMainte.KinsenSekou.RejectChanges()
 
@@ -719,14 +719,6 @@ Public Class FrmImportKinsen
         End Try
 
     End Function
-
-    Private Sub RemoveStagedRows(ByVal table As DataTable, ByVal rows As DataRow())
-        For Each r As DataRow In rows
-            If r.RowState <> DataRowState.Detached Then
-                table.Rows.Remove(r)
-            End If
-        Next
-    End Sub
 
 
 #End Region

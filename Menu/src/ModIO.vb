@@ -4,6 +4,16 @@ Imports Gslsn08.Win.Forms
 ''' <summary>Reading and writing the databases.</summary>
 Module ModIO
 
+    ''' <summary>
+    ''' Takes the rows staged for an import out of their table after a rollback, including those
+    ''' that an Update already accepted, so the dataset matches the database again.
+    ''' </summary>
+    Public Sub RemoveStagedRows(ByVal rows() As DataRow)
+        For Each r As DataRow In rows
+            If r.RowState <> DataRowState.Detached Then r.Table.Rows.Remove(r)
+        Next
+    End Sub
+
     ''' <summary>Fills the table with what the SQL selects from the database of the connection string.</summary>
     Public Sub GetDtFromMdb(ByVal connectionString As String, ByVal dt As DataTable, ByVal sql As String)
         Using cn As New OleDbConnection(connectionString), cmd As New OleDbCommand(sql, cn), da As New OleDbDataAdapter(cmd)
