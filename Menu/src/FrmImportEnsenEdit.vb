@@ -68,9 +68,9 @@ Public Class FrmImportEnsenEdit
             ' Duplicate 30 becomes 0 and 10 becomes 20. Any other value is left unchanged.
             Select Case _drCurrentImport.Duplicate
 
-                Case 30
+                Case DuplicateTypeEnsen.LineName
                     _drCurrentImport.Duplicate = DuplicateTypeEnsen.None
-                Case 10
+                Case DuplicateTypeEnsen.LineName_ControlCode
                     _drCurrentImport.Duplicate = DuplicateTypeEnsen.ControlCode
             End Select
             

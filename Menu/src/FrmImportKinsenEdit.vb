@@ -39,9 +39,9 @@ Public Class FrmImportKinsenEdit
                 ' Only codes 30 and 10 are remapped, to 0 and 20; any other Duplicate value is
                 ' left unchanged.
                 Select Case _drCurrentImport.Duplicate
-                    Case 30
+                    Case DuplicateTypeKinsen.LineName
                         _drCurrentImport.Duplicate = DuplicateTypeKinsen.None
-                    Case 10
+                    Case DuplicateTypeKinsen.LineName_ControlCode
                         _drCurrentImport.Duplicate = DuplicateTypeKinsen.ControlCode
                 End Select
                 _drCurrentImport.Bikou = ""
