@@ -1744,13 +1744,7 @@ Public Class FrmKinsenMain
     End Function
 
     Private Sub DataReload()
-        Dim dtOld As DataTable = Me._dtKinsen
-        Dim dtOldEdit As DataTable = Me._dtKinsenEdit
-
         If Me.SelectDataRead() = False Then Exit Sub
-
-        dtOld.Clear()
-        dtOldEdit.Clear()
 
         Me.dgvTettou.Columns("Key").Visible = False
         Me.dgvJyuudan.Columns("Key").Visible = False
