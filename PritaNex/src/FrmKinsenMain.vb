@@ -1659,19 +1659,13 @@ Public Class FrmKinsenMain
             cmd.Connection = myCon
             cmd.Transaction = tran
 
-            If Me.DataUpdate2(cmd, dlgMsg) = False Then
-                myCon.Close()
-                myCon.Dispose()
-                cmd.Dispose()
-                tran.Dispose()
-                Return False
-            End If
+            Dim saved As Boolean = Me.DataUpdate2(cmd, dlgMsg)
 
             myCon.Close()
             myCon.Dispose()
             cmd.Dispose()
             tran.Dispose()
-            Return True
+            Return saved
         End If
         Return False
 
