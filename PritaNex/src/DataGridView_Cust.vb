@@ -270,6 +270,7 @@ Partial Public Class DataGridView_Cust
                         PreviousCellMove(True)
                         e.Handled = True
                     End If
+                    Return True
                 End If
             ElseIf (Me.EnterFocus = EnterMode_Type.LeftRight) Then
                 If (e.KeyCode = Keys.Enter) Then
@@ -375,6 +376,10 @@ Partial Public Class DataGridView_Cust
         Dim i As Integer
         Dim j As Integer
 
+        If (CurrentRow Is Nothing) Then
+            Return Nothing
+        End If
+
         For i = CurrentRow.Index To Me.Rows.Count - 1
             If (CurrentRow.Index = i) Then
                 For j = CurrentCell.ColumnIndex + 1 To Me.Columns.Count - 1
@@ -403,6 +408,10 @@ Partial Public Class DataGridView_Cust
     Private Function PreviousCell() As DataGridViewCell
         Dim i As Integer
         Dim j As Integer
+
+        If (CurrentRow Is Nothing) Then
+            Return Nothing
+        End If
 
         For i = CurrentRow.Index To 0 Step -1
             If (CurrentRow.Index = i) Then
@@ -435,7 +444,7 @@ Partial Public Class DataGridView_Cust
 
         If (nxtCell Is Nothing) Then
             If (nextCtrl = True) Then
-                Me.TopLevelControl.SelectNextControl(form1.ActiveControl, False, True, True, True)
+                Me.TopLevelControl.SelectNextControl(form1.ActiveControl, True, True, True, True)
             End If
         Else
             ' Exceptions from changing CurrentCell are discarded, so a refused move ends without
@@ -455,7 +464,7 @@ Partial Public Class DataGridView_Cust
 
         If (preCell Is Nothing) Then
             If (preCtrl = True) Then
-                Me.TopLevelControl.SelectNextControl(form1.ActiveControl, True, True, True, True)
+                Me.TopLevelControl.SelectNextControl(form1.ActiveControl, False, True, True, True)
             End If
         Else
             Try
